@@ -1,0 +1,71 @@
+Module EnumVarie
+
+    Public Const Start_Instr_List As Integer = 900
+    Public Const End_Instr_List As Integer = 905
+
+    ''' <summary>
+    ''' Values start at 0 in declared order, so reordering members changes their stored values.
+    ''' </summary>
+    Public Enum EButtonRet
+        ButtonOk
+        ButtonCancel
+        ButtonNext
+        ButtonBack
+    End Enum
+
+    Public Enum EFormType
+        ftDialog
+        ftWizard
+    End Enum
+
+    ''' <summary>
+    ''' Com1 starts at 1, so each value equals its port number: Com1 = 1, Com10 = 10.
+    ''' </summary>
+    Public Enum eSerialPort
+        Com1 = 1
+        Com2
+        Com3
+        Com4
+        Com5
+        Com6
+        Com7
+        Com8
+        Com9
+        Com10
+    End Enum
+
+    Public Enum eDateMode
+        dmDayMonth
+        dmMonthDay
+    End Enum
+
+    Public Enum eTimeMode
+        tmNormalTime
+        tmAMPMTime
+    End Enum
+
+    Public Enum ePasswordMode
+        epLogin
+        epNew
+    End Enum
+
+    Public Enum eAction
+        ReadConfig
+        WriteConfig
+        ViewVariable
+        NewEditConfig
+        ResetCmd
+        ManualDataDownload
+        AutomaticDataDownload
+        ReadDBInfo
+        ReadInstrInfo
+        ImportConfig
+        ExportConfig
+    End Enum
+
+    Public Enum eAddEditLocation
+        aelAddLocation
+        aelEditLocation
+    End Enum
+
+End Module
