@@ -437,7 +437,7 @@ Partial Public Class CPrintTable
                     ' Column titles are repeated for each side-by-side block, and on every
                     ' continuation page.
                     cs = GridTableStyle(idxL)
-                    cs.Size = New Size(m_drm.Width(idxL), cs.Size.Height)
+                    cs.Size = New Size(m_drm.WidthCell(idxL), cs.Size.Height)
                     cs.Point = New Point(m_PrintPoint.X + m_drm.LeftPosCell(idxL, idxLV), m_PrintPoint.Y)
                     If bDraw Then cs.Draw(e.Graphics, TableDataValue(idxL))
                 Next
@@ -482,7 +482,7 @@ Partial Public Class CPrintTable
 
                     For j = 1 To m_drm.Columns
                         cs = GridTableStyle(j + m_drm.Columns)
-                        cs.Size = New Size(m_drm.Width(j), cs.Size.Height)
+                        cs.Size = New Size(m_drm.WidthCell(j), cs.Size.Height)
                         cs.Point = New Point(m_PrintPoint.X + m_drm.LeftPosCell(j, idxLV), m_PrintPoint.Y)
                         If bDraw Then
                             ' Past the last value, empty cells are drawn so the final row keeps

@@ -7,6 +7,16 @@ Imports System.Drawing
 ''' EnabledMask holds one bit per position.
 ''' </summary>
 Public Class CTortalorRadioButtonsGroup
+    ''' <summary>Positions of the network page's operation mode buttons: one device or a group.</summary>
+    Public Enum eOperationMode
+        ChangeDevice = 0
+        ChangeDeviceSelGroup = 1
+    End Enum
+    ''' <summary>Positions of the network page's address buttons: search the address or use the one typed.</summary>
+    Public Enum eSelNetworkAdd
+        CurrentDevice = 0
+        NewDevice = 1
+    End Enum
 
 #Region "member "
 

@@ -16,6 +16,12 @@ Public Class CWizardTabs
     'Array che contiene le chiavi dell'oggento "Wizard"
     '
     Private m_Keys As String()
+
+    Public Sub New()
+        m_CollFWizard = New Dictionary(Of String, FWizardBase)
+        m_CollCDataWizard = New Dictionary(Of String, CDataWizardBase)
+        m_CollLocalCDataWizard = New Dictionary(Of String, CDataWizardBase)
+    End Sub
     '
     'Titolo dell'oggetto wizard
     '
@@ -161,6 +167,7 @@ Public Class CWizardTabs
         ' working copies through it.
         Dim pParam As New CWizardTabsEventArgs(m_CollLocalCDataWizard, "")
         Dim iPos As Integer = -1
+        m_ButtonRet = EButtonRet.ButtonStart
 
         SetInitialPositionForms()
         SetData()

@@ -41,27 +41,6 @@ Public Enum StopBits As Byte
 End Enum
 
 ''' <summary>
-''' Implicit values start at 0 in declaration order, so inserting a member renumbers every member
-''' after it.
-''' </summary>
-Public Enum eCommStatus
-    csOpenCommError ' comm apertura errore comunicazione
-    csCommSettingsError ' comm comm settings error
-    csCommCreateThreadsError
-    csCommWriteMsgError
-    csByteToReadError
-    csCommWriteDataError
-    csCommWriteDataDone
-    csHandleCommEventError
-    csCommUartError
-    csSetupCommEventError
-    csHandleReadEventError
-    csSetupReadEventError
-    csReadDataReady
-    csReadDataTimeoutError
-End Enum
-
-''' <summary>
 ''' Single-bit masks, so each line is tested with And against a status word.
 ''' </summary>
 Public Enum eModemStatusBits

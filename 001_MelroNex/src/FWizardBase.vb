@@ -71,7 +71,7 @@ Public Class FWizardBase
         OnLoad(sender, e)
     End Sub
 
-    Protected Sub OnLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Protected Overloads Sub OnLoad(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The constructor only stores the type. Assigning it through the property applies button
         ' visibility and the Accept and Cancel buttons.
         FormType = m_FormType
@@ -93,7 +93,7 @@ Public Class FWizardBase
         SetWizardButtons()
     End Sub
 
-    Protected Sub OnShown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Protected Overloads Sub OnShown(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Reset on every Shown, so closing through the title bar reports Cancel.
         m_ButtonRet = EButtonRet.ButtonCancel
     End Sub
@@ -126,10 +126,13 @@ Public Class FWizardBase
         KeyForHelp = String.Format("{0}.htm", Me.Name)
     End Function
 
-    Public Shared ReadOnly Property PointDesktopLocation() As Point
+    Public Shared Property PointDesktopLocation() As Point
         Get
             PointDesktopLocation = m_PointDesktopLocation
         End Get
+        Set(ByVal value As Point)
+            m_PointDesktopLocation = value
+        End Set
     End Property
 
     Public Shared Property HelpFilePath() As String

@@ -48,6 +48,8 @@ Public Class FensaVik4or6DigitBox
             System.Reflection.BindingFlags.NonPublic Or _
             System.Reflection.BindingFlags.FlattenHierarchy)
 
+        ' Mono's UpDownBase names the same parts txtView and spnSpinner.
+        If fieldInfo Is Nothing Then fieldInfo = GetType(UpDownBase).GetField(If(fieldName = "upDownEdit", "txtView", "spnSpinner"), System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
         ' Returns Nothing when the field does not exist or does not hold a T.
         If fieldInfo Is Nothing Then Return Nothing
 

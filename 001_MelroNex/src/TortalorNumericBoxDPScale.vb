@@ -62,6 +62,8 @@ Public Class TortalorNumericBoxDPScale
     Dim fi As System.Reflection.FieldInfo = GetType(NumericUpDown).GetField(fieldName, System.Reflection.BindingFlags.NonPublic Or _
     System.Reflection.BindingFlags.Instance Or _
     System.Reflection.BindingFlags.FlattenHierarchy)
+    ' Mono's UpDownBase names the same parts txtView and spnSpinner.
+    If fi Is Nothing Then fi = GetType(UpDownBase).GetField(If(fieldName = "upDownEdit", "txtView", "spnSpinner"), System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
     ' Nothing comes back when the field name is not found, or when TryCast fails because the value
     ' is not a T.
     If fi Is Nothing Then

@@ -15,4 +15,15 @@ Public Enum eSerialError
     seFrameRx
     seHostDisconnect
     seSocketErrorNonGestito
+    NoError = seNone
+    CancelTxRx = seCancel
+    Cancel = seCancel
+    ExitModeManager = seCancel
+    TimeOut = seTimeOut
+    MaxSequentialTimeOut = seTimeOut
+    NAck = seTimeOut
+    Uart = seUart
+    UARTOverrun = seUart
+    CRC = seCRC
+    CRCError = seCRC
 End Enum

@@ -252,10 +252,9 @@ Public Class CAlarm
         ' in funzione del ClassName devo caricare dalla tabella corretta .
         ' si ipotizza che il nomedelta tabella abbia tutti gli indici presenti
         ' metodo dinamico
-        Dim tabella As DataTable = My.DataBase.DBInstrConfig.ReadGenericTableCAlarmX(CType(ClassName.Substring(ClassName.Length - 1), Int16))
-        ' carica sempre il primo record
+        Dim tabella As DataTable = My.DataBase.DBInstrConfig.ReadGenericTableCAlarmX(CType(ClassName.Substring(ClassName.Length - 1), Int16), IDProgramma)
+        ' carica il record del programma
         Dim riga As DataRow = tabella.Rows(0)
-        ' si ipotizza l'esistenza di un solo programma, se trova più programmi carica il primo in assoluto
         With riga
             ' Ipotesi molto forte il campo "m_ConfigurazioneOK" sia già stato verificato per arrivare qui
             ' copia i dati letti nelle proprietà
@@ -277,10 +276,10 @@ Public Class CAlarm
         MyBase.SaveDataToDBInstr(IDProgramma, create)
 
         ' metodo dinamico
-        Dim tabella As DataTable = My.DataBase.DBInstrConfig.ReadGenericTableCAlarmX(CType(ClassName.Substring(ClassName.Length - 1), Int16))
+        Dim tabella As DataTable = My.DataBase.DBInstrConfig.ReadGenericTableCAlarmX(CType(ClassName.Substring(ClassName.Length - 1), Int16), IDProgramma)
         Dim riga As DataRow
-        ' With create a new row is built for IDProgramma. Otherwise the first existing row is
-        ' overwritten, so the table must not be empty.
+        ' With create a new row is built for IDProgramma. Otherwise the program's existing row is
+        ' overwritten, so it must exist.
         If create Then
             ' crea una nuova riga solo se il database è stato creato nella tabella "DB_Instrument". Infatti
             ' oltre cahe contenere il campo interno progressivo (campo ID) 
@@ -320,29 +319,29 @@ Public Class CAlarm
         Dim chClassName As Short = CType(ClassName.Substring(ClassName.Length - 1), Int16)
         Select Case chClassName
             Case 1
-                m_MapAlarm = New CMemoryMap(57389, 9, MemoryMapReadWrite.ReadWrite, CType(16383, Int16))
+                m_MapAlarm = New CMemoryMap(57389, 9, MemoryMapReadWrite.ReadWrite, CType(16383, CInstrBaseInfo.MainModuleModel), 0)
 
-                m_MapAlarmTFx_1 = New CMemoryMap(8370, 6, MemoryMapReadWrite.ReadWrite, CType(20479, Int16))
+                m_MapAlarmTFx_1 = New CMemoryMap(8370, 6, MemoryMapReadWrite.ReadWrite, CType(20479, CInstrBaseInfo.MainModuleModel), 0)
 
-                m_MapAlarmTFx_2 = New CMemoryMap(8394, 14, MemoryMapReadWrite.ReadWrite, CType(20479, Int16))
+                m_MapAlarmTFx_2 = New CMemoryMap(8394, 14, MemoryMapReadWrite.ReadWrite, CType(20479, CInstrBaseInfo.MainModuleModel), 0)
             Case 2
-                m_MapAlarm = New CMemoryMap(57398, 9, MemoryMapReadWrite.ReadWrite, CType(16383, Int16))
+                m_MapAlarm = New CMemoryMap(57398, 9, MemoryMapReadWrite.ReadWrite, CType(16383, CInstrBaseInfo.MainModuleModel), 0)
 
-                m_MapAlarmTFx_1 = New CMemoryMap(8376, 6, MemoryMapReadWrite.ReadWrite, CType(20479, Int16))
+                m_MapAlarmTFx_1 = New CMemoryMap(8376, 6, MemoryMapReadWrite.ReadWrite, CType(20479, CInstrBaseInfo.MainModuleModel), 0)
 
-                m_MapAlarmTFx_2 = New CMemoryMap(8408, 14, MemoryMapReadWrite.ReadWrite, CType(20479, Int16))
+                m_MapAlarmTFx_2 = New CMemoryMap(8408, 14, MemoryMapReadWrite.ReadWrite, CType(20479, CInstrBaseInfo.MainModuleModel), 0)
             Case 3
-                m_MapAlarm = New CMemoryMap(57407, 9, MemoryMapReadWrite.ReadWrite, CType(16383, Int16))
+                m_MapAlarm = New CMemoryMap(57407, 9, MemoryMapReadWrite.ReadWrite, CType(16383, CInstrBaseInfo.MainModuleModel), 0)
 
-                m_MapAlarmTFx_1 = New CMemoryMap(8382, 6, MemoryMapReadWrite.ReadWrite, CType(20479, Int16))
+                m_MapAlarmTFx_1 = New CMemoryMap(8382, 6, MemoryMapReadWrite.ReadWrite, CType(20479, CInstrBaseInfo.MainModuleModel), 0)
 
-                m_MapAlarmTFx_2 = New CMemoryMap(8422, 14, MemoryMapReadWrite.ReadWrite, CType(20479, Int16))
+                m_MapAlarmTFx_2 = New CMemoryMap(8422, 14, MemoryMapReadWrite.ReadWrite, CType(20479, CInstrBaseInfo.MainModuleModel), 0)
             Case 4
-                m_MapAlarm = New CMemoryMap(57416, 9, MemoryMapReadWrite.ReadWrite, CType(16383, Int16))
+                m_MapAlarm = New CMemoryMap(57416, 9, MemoryMapReadWrite.ReadWrite, CType(16383, CInstrBaseInfo.MainModuleModel), 0)
 
-                m_MapAlarmTFx_1 = New CMemoryMap(8388, 6, MemoryMapReadWrite.ReadWrite, CType(20479, Int16))
+                m_MapAlarmTFx_1 = New CMemoryMap(8388, 6, MemoryMapReadWrite.ReadWrite, CType(20479, CInstrBaseInfo.MainModuleModel), 0)
 
-                m_MapAlarmTFx_2 = New CMemoryMap(8436, 14, MemoryMapReadWrite.ReadWrite, CType(20479, Int16))
+                m_MapAlarmTFx_2 = New CMemoryMap(8436, 14, MemoryMapReadWrite.ReadWrite, CType(20479, CInstrBaseInfo.MainModuleModel), 0)
         End Select
     End Sub
 

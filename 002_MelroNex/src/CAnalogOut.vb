@@ -19,8 +19,8 @@ Public Class CAnalogOut : Inherits CScaleDataWizard : Implements IMemoryMap
     ' 2104=MaxOut (2 byte)
     ' 2105=TipoSegnale (2 byte)
     '***************************************************************************
-    Private m_MapE053_E055 As New CMemoryMap(&HE053US, 3, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.ALL, 0)
-    Private m_Map2102_2109 As New CMemoryMap(&H2102, 8, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.ModelloFinoAC21, 0)
+    Private m_MapE053_E055 As New CMemoryMap(&HE053US, 3, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX_TRX_LSY, 0)
+    Private m_Map2102_2109 As New CMemoryMap(&H2102, 8, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
 #End Region
 
 #Region " Constructor "

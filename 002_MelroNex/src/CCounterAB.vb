@@ -31,9 +31,9 @@ Public Class CCounterAB
     Private m_RangeTF12 As CRangeTF12 = Nothing
 
     'Memory Map of selrct info
-    Private m_Map200E_2013 As CMemoryMap = New CMemoryMap(&H200E, 6, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.UCSY)
-    Private m_Map201A_201F As CMemoryMap = New CMemoryMap(&H201A, 6, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.UCSY)
-    Private m_Map2024_2029 As CMemoryMap = New CMemoryMap(&H2024, 6, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.UCSY)
+    Private m_Map200E_2013 As CMemoryMap = New CMemoryMap(&H200E, 6, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
+    Private m_Map201A_201F As CMemoryMap = New CMemoryMap(&H201A, 6, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
+    Private m_Map2024_2029 As CMemoryMap = New CMemoryMap(&H2024, 6, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
 
 #End Region
 

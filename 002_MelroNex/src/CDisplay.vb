@@ -18,12 +18,12 @@ Public Class CDisplay
     Private m_Password As Int16
     Private m_ModInstr As CModInstr = Nothing
     '
-    Private m_MapE000 As New CMemoryMap(&HE000, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel._4_16_32_UDM40, False)
-    Private m_MapE004 As New CMemoryMap(&HE004, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel._4_16_32_UDM40, False)
-    Private m_MapE005 As New CMemoryMap(&HE005, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel._4_16_32_UDM40, False)
+    Private m_MapE000 As New CMemoryMap(&HE000, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX_TRX_LSY, 0)
+    Private m_MapE004 As New CMemoryMap(&HE004, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX_TRX_LSY, 0)
+    Private m_MapE005 As New CMemoryMap(&HE005, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX_TRX_LSY, 0)
     '
-    Private m_Map2000 As New CMemoryMap(&H2000, 2, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.UDM40, False)
-    Private m_Map2002 As New CMemoryMap(&H2002, 2, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.UDM40, False)
+    Private m_Map2000 As New CMemoryMap(&H2000, 2, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
+    Private m_Map2002 As New CMemoryMap(&H2002, 2, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
     '
     ''' <summary>
     ''' Costruttore

@@ -32,26 +32,26 @@ Public Class CElettricVariable : Implements IMemoryMap
     Dim m_InstrInfo As CInstrInfo = Nothing
     'Mappe modificabili
     '----------------------------------
-    Dim m_MapE008 As New CMemoryMap(&HE008US, 1, MemoryMapReadWrite.ReadWrite, 16383, 0) 'solo tfx2017.2 
+    Dim m_MapE008 As New CMemoryMap(&HE008US, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX_TRX_LSY, 0) 'solo tfx2017.2 
     ''' <summary>
     ''' Add enables the E008 family (E008 decimal point, 3001 value, 3005 status) and the 1000
     ''' family below independently of each other.
     ''' </summary>
-    Dim m_Map3001 As New CMemoryMap(&H3001S, 1, MemoryMapReadWrite.ReadWrite, 8191, 0)
-    Dim m_Map3005 As New CMemoryMap(&H3005S, 1, MemoryMapReadWrite.ReadWrite, 8191, 0)
+    Dim m_Map3001 As New CMemoryMap(&H3001S, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX, 0)
+    Dim m_Map3005 As New CMemoryMap(&H3005S, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX, 0)
     '----------------------------------
-    Dim m_Map1000_1003 As New CMemoryMap(&H1000S, 4, MemoryMapReadWrite.ReadWrite, 20479, 0)
-    Dim m_Map100D As New CMemoryMap(&H100DS, 1, MemoryMapReadWrite.ReadWrite, 20479, 0)
+    Dim m_Map1000_1003 As New CMemoryMap(&H1000S, 4, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
+    Dim m_Map100D As New CMemoryMap(&H100DS, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
     '----------------------------------
-    Dim m_Map2014 As New CMemoryMap(&H2014S, 1, MemoryMapReadWrite.ReadWrite, 20479, 0)
-    Dim m_Map201E As New CMemoryMap(&H201ES, 1, MemoryMapReadWrite.ReadWrite, 20479, 0)
+    Dim m_Map2014 As New CMemoryMap(&H2014S, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
+    Dim m_Map201E As New CMemoryMap(&H201ES, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
     ''' <summary>
     ''' Same address as m_Map201E but a separate buffer: m_Map201E gives the App0 decimal point
     ''' and m_Map201Ebis the App1 one. Add never enables both in one call, because function 7
     ''' takes the 2014 branch.
     ''' </summary>
-    Dim m_Map201Ebis As New CMemoryMap(&H201ES, 1, MemoryMapReadWrite.ReadWrite, 20479, 0)
-    Dim m_Map2024 As New CMemoryMap(&H2024S, 1, MemoryMapReadWrite.ReadWrite, 20479, 0)
+    Dim m_Map201Ebis As New CMemoryMap(&H201ES, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
+    Dim m_Map2024 As New CMemoryMap(&H2024S, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
 
     Public Sub New()
         InitClass()

@@ -18,8 +18,8 @@ Public Class CFiltroDigitale
     Private m_ModInstr As CModInstr = Nothing
     Private m_RangeTF12 As CRangeTF12 = Nothing
     '
-    Private m_MapE051_E052 As New CMemoryMap(&HE051, 2, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel._4_16_32_UDM40, False)
-    Private m_Map210A_210D As New CMemoryMap(&H210A, 4, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.UDM40, False)
+    Private m_MapE051_E052 As New CMemoryMap(&HE051, 2, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX_TRX_LSY, 0)
+    Private m_Map210A_210D As New CMemoryMap(&H210A, 4, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
     '
     ''' <summary>
     ''' Costruttore

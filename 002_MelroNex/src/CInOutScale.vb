@@ -8,6 +8,30 @@ Public Class CInOutScale
 
     Implements IMemoryMap
 
+    ''' <summary>Aux-port command resource numbers: ID_n = n.</summary>
+    Private Enum FindCommandID As Integer
+        ID_1506 = 1506
+        ID_1507 = 1507
+        ID_1508 = 1508
+        ID_1509 = 1509
+        ID_1510 = 1510
+        ID_1511 = 1511
+        ID_1705 = 1705
+        ID_1706 = 1706
+        ID_1707 = 1707
+        ID_1708 = 1708
+        ID_1709 = 1709
+        ID_1710 = 1710
+        ID_1711 = 1711
+        ID_1712 = 1712
+        ID_1713 = 1713
+        ID_1714 = 1714
+        ID_1715 = 1715
+        ID_1716 = 1716
+        ID_1717 = 1717
+        ID_1751 = 1751
+    End Enum
+
 #Region "Dichiarazione variabili"
     ''' <summary>
     ''' With the 5 - DigitalPoint encoding, the default of 5 is written to the instrument as 0.
@@ -28,23 +52,23 @@ Public Class CInOutScale
     ''' The count is in 16-bit words: 5 words is the 10 bytes FillMap writes at offsets 0..8. This
     ''' map and m_MapE00B are added only for "CInOutScale".
     ''' </summary>
-    Private m_MapE006_E00A As New CMemoryMap(&HE006US, 5, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.AllCounter, 0)
-    Private m_MapE00B As New CMemoryMap(&HE00BUS, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.AllUD, 0)
+    Private m_MapE006_E00A As New CMemoryMap(&HE006US, 5, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX_TRX_LSY, 0)
+    Private m_MapE00B As New CMemoryMap(&HE00BUS, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX_TRX_LSY, 0)
 #End Region
 
 #Region "Dichiarazione variabili mappa di memoria per misurazioni generiche"
     ''' <summary>
     ''' 12 words gives 24 bytes, holding six 4-byte fields at offsets 0..20 as written in FillMap.
     ''' </summary>
-    Private m_MapScalingCounterA As New CMemoryMap(&H200ES, 12, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.AllUDMBD, 0)
-    Private m_MapLinearizeA As New CMemoryMap(&H202AS, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.AllUDMBD, 0)
+    Private m_MapScalingCounterA As New CMemoryMap(&H200ES, 12, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
+    Private m_MapLinearizeA As New CMemoryMap(&H202AS, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
     ''' <summary>
     ''' 6 words gives 12 bytes: digits, min and max at offsets 0, 4 and 8. m_MapScalingDisplayF uses
     ''' the same layout.
     ''' </summary>
-    Private m_MapScalingElectricF As New CMemoryMap(&H201ES, 6, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.AllUDMBD, 0)
-    Private m_MapLinearizeF As New CMemoryMap(&H206ES, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.AllUDMBD, 0)
-    Private m_MapScalingDisplayF As New CMemoryMap(&H2024S, 6, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.AllUDMBD, 0)
+    Private m_MapScalingElectricF As New CMemoryMap(&H201ES, 6, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
+    Private m_MapLinearizeF As New CMemoryMap(&H206ES, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
+    Private m_MapScalingDisplayF As New CMemoryMap(&H2024S, 6, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
 #End Region
 
 #End Region

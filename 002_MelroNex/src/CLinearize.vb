@@ -19,7 +19,7 @@ Public Class CLinearize
 
     ' - Interface IMemoryMap
 
-    Private m_MapE00C_E02C As New CMemoryMap(&HE00C, 33, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.BM_DUE_3_TUTTI, 0)
+    Private m_MapE00C_E02C As New CMemoryMap(&HE00C, 33, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX_TRX_LSY, 0)
 
     ' - Interface IMemoryMap
 
@@ -185,9 +185,9 @@ Public Class CLinearize
         If ClassName = "CLinearize" Then
             ' Each channel block is 66 long. B starts at &H206E = &H202C + 66, so the two
             ' tables sit back to back.
-            m_MapLinearizeA_LinearizeF = New CMemoryMap(&H202C, 66, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.BM_MASTER_SLOTTED, 0)
+            m_MapLinearizeA_LinearizeF = New CMemoryMap(&H202C, 66, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
         Else
-            m_MapLinearizeA_LinearizeF = New CMemoryMap(&H206E, 66, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.BM_MASTER_SLOTTED, 0)
+            m_MapLinearizeA_LinearizeF = New CMemoryMap(&H206E, 66, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TFX, 0)
         End If
     End Sub
 
@@ -286,7 +286,7 @@ Public Class CLinearize
                         Next
                     End If
                 End If
-            Case CModInstr.Slot.S_UDM20
+            Case CModInstr.Slot.S_UDM20, CModInstr.Slot.B
                 If ClassName = "CLinearize" Then
                     If ListCommand(21) = String.Format(CWelneRelGlobal.ResourcesString(1717), "YES") Then
                         ' - Linearize n.
@@ -338,7 +338,7 @@ Public Class CLinearize
                         Next
                     End If
                 End If
-            Case CModInstr.Slot.S_UDM20          'Strumento B
+            Case CModInstr.Slot.S_UDM20, CModInstr.Slot.B          'Strumento B
                 Dim lSoluz As CFloatToIntDPScale
                 ' The UDM60 variant formats with 6 instead of 4. The UDM10-group branch above
                 ' always uses 4.

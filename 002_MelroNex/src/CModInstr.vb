@@ -2,6 +2,18 @@ Public Class CModInstr
     Inherits CScaleDataWizard
     Implements IMemoryMap
 
+    ''' <summary>SlotA module codes (CInstrBaseInfo, bits 10-12). A and B are the two counter-capable TF modules.</summary>
+    Public Enum Slot As Short
+        S_UDM10 = 0
+        S_UDM11 = 1
+        S_UDMH2O = 2
+        S_TRX = 3
+        S_UDM20 = 4
+        A = 4
+        B = 5
+        S_BMT10 = 6
+    End Enum
+
     'mapping proprietà serializzate
     Private m_NomeProgramma As String = ""                                  'Campo Mapping della proprietà NomeProgramma
     Private m_ModelloStrumento As Short = 0                                 'Campo Mapping della proprietà ModelloStrumento

@@ -10,6 +10,22 @@ Imports Microsoft.VisualBasic
 ''' stop bits and network address, and reads or writes memory words and record files.
 ''' </summary>
 Public Class CModbusConnect
+    ' CCommConfig.InterfaceType: 0 is the aux port, 1 and 2 are Modbus RTU.
+    Private Enum InterfaceType
+        AuxRs232 = 0
+        Rs422 = 1
+        Rs485 = 2
+    End Enum
+    ' CNetworkAddMsgSetup.ModeConfig.
+    Private Enum ConfigNetworkMode
+        SingleAdd = CNetworkAddMsgSetup.eModeSetup.OnDevice
+        GroupAdd = CNetworkAddMsgSetup.eModeSetup.ModeGroupInstr
+    End Enum
+    ' CNetworkAddMsgSetup.OperationMode.
+    Private Enum OperativeMode
+        Normal = 0
+        Recipe = 1
+    End Enum
     '
     ' Variabili per eseguire il callBack dell'avanzamento delle operazioni
     Private m_OperationTotalStepCallBack As OperationTotalStepCallBack = Nothing

@@ -7,6 +7,11 @@ Imports System.ComponentModel
 ' Class CNetworkAddMsgSetup
 '*************************************************************************
 Public Class CNetworkAddMsgSetup : Inherits CDataWizardBase
+    ''' <summary>ModeConfig: 0 one device on a point-to-point line (address scan), 1 a network of instruments.</summary>
+    Public Enum eModeSetup
+        OnDevice = 0
+        ModeGroupInstr = 1
+    End Enum
     ''' <summary>
     ''' Network address settings shown in a property grid and stored in My.Settings. There are
     ''' two independent sets, chosen by the name passed to LoadData and SaveData: "" or

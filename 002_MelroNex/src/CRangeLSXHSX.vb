@@ -18,12 +18,12 @@ Public Class CRangeLSXHSX
 
     'definisco le compatibilità per la lettura scrittura della memory map
     Private m_MapE001_E003 As CMemoryMap = New CMemoryMap(
-        &HE001US, 3S, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.ReconAllFour, CByte(0))
+        &HE001US, 3S, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX, CByte(0))
     ''' <summary>
     ''' Holds DigitalInFunction in one word at bytes 0-1.
     ''' </summary>
     Private m_MapE058 As CMemoryMap = New CMemoryMap(
-        &HE058US, 1S, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.ReconAllFour, CByte(0))
+        &HE058US, 1S, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_LSX_LSE_HSX, CByte(0))
 
     Public Sub New()
         MyBase.New("CRangeLSXHSX")

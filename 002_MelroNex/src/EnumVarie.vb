@@ -3,19 +3,21 @@ Module EnumVarie
     Public Const Start_Instr_List As Integer = 900
     Public Const End_Instr_List As Integer = 905
 
-    ''' <summary>
-    ''' Values start at 0 in declared order, so reordering members changes their stored values.
-    ''' </summary>
-    Public Enum EButtonRet
-        ButtonOk
-        ButtonCancel
-        ButtonNext
-        ButtonBack
+    ''' <summary>TFxFunction codes: 0 dual A+F, 6 single channel.</summary>
+    Public Enum eTFx_Function As Short
+        ThermoCouple = 0
+        SingleDifferential = 6
     End Enum
 
-    Public Enum EFormType
-        ftDialog
-        ftWizard
+    ''' <summary>TFxFunction codes of the counter functions (CRangeTF12.SubInstrFunction).</summary>
+    Public Enum eTF16Func As Short
+        TFCountBTotalGlossRate = 7
+        TFCountAModAceleration = 8
+    End Enum
+
+    ''' <summary>DPScaleFixed index: 5 = no decimals.</summary>
+    Public Enum eDigitalPoint
+        secondi = 5
     End Enum
 
     ''' <summary>

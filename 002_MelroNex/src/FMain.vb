@@ -20,7 +20,7 @@ Public Class FMain
 
     Const IDProgrammaEditSetupInstrument = 2 'Programma riservato per WizardEditSetupInstrument
 
-    Private WithEvents m_ListProgrammi As CDellaListView 'Gestione della lista degli impianti
+    Private WithEvents m_ListProgrammi As CTortalorListView 'Gestione della lista degli impianti
 
     ''' <summary>
     ''' -1 until ChangedItem runs. Export, edit, delete, send and print all act on this ID, not on
@@ -48,7 +48,7 @@ Public Class FMain
         Icon = My.Resources.AutomaticDownload
 
         ' Add any initialization after the InitializeComponent() call.
-        m_ListProgrammi = New CDellaListView(lvProgram)
+        m_ListProgrammi = New CTortalorListView(lvProgram)
         m_ListProgrammi.Clear()
 
         ' A single column with a hidden header: the list shows only program names.
@@ -250,7 +250,7 @@ Public Class FMain
 
             Dim RetValue As EButtonRet = Wizard.Start
 
-            If RetValue = EButtonRet.OK Then
+            If RetValue = EButtonRet.ButtonOk Then
                 Trace.WriteLine("Uscito dal wizard con OK.")
                 'Salvo i dati del modulo e restituisco un oggetto ControlItem
                 If cmdMode = ModeProgramma.Create Then
@@ -501,7 +501,7 @@ Public Class FMain
             Wizard.Add(WizNetAddMsgSetup, m_NetworkAddMsgSetup)    'Valangano i dati di configurazione memorizzati
             Wizard.Add(WizEndMessage, New CDataWizardBase("CFinalMessage"))    'Valangano i dati di configurazione memorizzati
 
-            If Wizard.Start = EButtonRet.OK Then
+            If Wizard.Start = EButtonRet.ButtonOk Then
                 m_CommConfig.SaveData("Manual")
                 m_NetworkAddMsgSetup.SaveData("Manual")
                 'Memorizzo nella variabile m_CommConfig la configurazione corrente, in modo tale che se
@@ -550,7 +550,7 @@ Public Class FMain
             Wizard.Add(WizNetAddMsgSetup, m_NetworkAddMsgSetup)    'Valangano i dati di configurazione memorizzati
             Wizard.Add(WizEndMessage, New CDataWizardBase("CFinalMessage"))    'Valangano i dati di configurazione memorizzati
 
-            If Wizard.Start = EButtonRet.OK Then
+            If Wizard.Start = EButtonRet.ButtonOk Then
                 m_CommConfig.SaveData("Manual")
                 m_NetworkAddMsgSetup.SaveData("Manual")
                 'Memorizzo nella variabile m_CommConfig la configurazione corrente, in modo tale che se
@@ -689,12 +689,12 @@ Public Class FMain
 
 
     Private Sub tsPrintOption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsPrintOption.Click
-        Dim frmOption As New FOption(EFormType.eOffline)
+        Dim frmOption As New FOption(EFormType.ftDialog)
         frmOption.LocalData = m_Option
         frmOption.ShowDialog()
 
         ' The options are saved only when the dialog closes with OK.
-        If frmOption.ButtonRet = EButtonRet.OK Then
+        If frmOption.ButtonRet = EButtonRet.ButtonOk Then
             m_Option.SaveData("")
         End If
 
@@ -777,7 +777,7 @@ Public Class FMain
 
             WizData.Add(WizEndMessage, New CDataWizardBase("CFinalMessage"))
 
-            If WizData.Start = EButtonRet.OK Then
+            If WizData.Start = EButtonRet.ButtonOk Then
                 m_CommConfig.SaveData("Manual")
                 m_NetworkAddMsgSetup.SaveData("Manual")
                 FormCalibr = New FViewInstrData

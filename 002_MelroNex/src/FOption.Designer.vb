@@ -227,7 +227,7 @@ Partial Class FOption
         Me.CancelButton = Me.cmdCancel
         Me.ClientSize = New System.Drawing.Size(608, 399)
         Me.Controls.Add(Me.tsPrintOption)
-        Me.FormType = MelroNex.EFormType.FWizard
+        Me.FormType = MelroNex.EFormType.ftWizard
         Me.Name = "FOption"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Controls.SetChildIndex(Me.tsPrintOption, 0)

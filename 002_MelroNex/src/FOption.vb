@@ -14,6 +14,8 @@ Public Class FOption
     Public Sub New(ByVal ft As EFormType)
         MyBase.new(ft)
         InitClass()
+        ' InitializeComponent sets the designer's FormType: the caller's wins.
+        FormType = ft
     End Sub
 
     Private Sub InitClass()

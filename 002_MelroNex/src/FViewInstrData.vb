@@ -4,6 +4,25 @@ Option Strict On
 Imports WelneRel
 
 Public Class FViewInstrData
+  ' Selectors of CTortalorWorker.UserInterfaceUpdate (-1 is text only).
+  Private Enum SelectMsg As Integer
+    MsgBox = 1
+    InstrDescription = 2
+    InstrData = 3
+    CommFail = 4
+  End Enum
+  ' What ElettricVariable(i) returns.
+  Private Enum ValDataType
+    Value = CElettricVariable.eValueStatus.Normal
+    Freeze = CElettricVariable.eValueStatus.OverScale
+    Positiv = CElettricVariable.eValueStatus.EEEEPos
+    Negativ = CElettricVariable.eValueStatus.EEEENeg
+  End Enum
+  ' CNetworkAddMsgSetup.OperationMode.
+  Private Enum OperationMode
+    SingleAddr = 0
+    GroupNetwork = 1
+  End Enum
   ''' <summary>
   ''' Serves both as the pause in milliseconds after each read step and as the progress bar maximum
   ''' set in ReadInstantaneousVariableInstr.

@@ -42,7 +42,7 @@ Public Class FWAnalogOut
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
         frmChannel.Visible = m_AnalogOut.ModInstr.InstrBaseInfo.IsUDM60
         ' se è abilitata l'uscita analogica quando TF = 6
-        frmChannel.Enabled = (m_AnalogOut.RangeTF12.TFxFunction <> EnumStato.eRangeTF12.eAnalogOutput)
+        frmChannel.Enabled = (m_AnalogOut.RangeTF12.TFxFunction <> EnumVarie.eTFx_Function.SingleDifferential)
         MyBase.OnLoad(e)
     End Sub
 

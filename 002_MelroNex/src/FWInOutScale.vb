@@ -73,8 +73,8 @@ Public Class FWInOutScale
             .MaxMeasureScale = m_MaxMeasureScale.Value
             '
             .Linearizzazione = CShort(m_Linearizzazione.SelectedItem)
-            ' The scales are only applied to the instrument for these two buttons.
-            If ButtonRet = EButtonRet.MET_BTREThe Or ButtonRet = EButtonRet.MET_BTRESAVE Then
+            ' The scales are only applied for Next and Finish/OK.
+            If ButtonRet = EButtonRet.ButtonNext Or ButtonRet = EButtonRet.ButtonOk Then
                 .SetElectricScale()
                 .SetDisplayScale()
             End If
@@ -195,7 +195,7 @@ Public Class FWInOutScale
     Protected Overrides Function ValidateData() As Boolean
         ' This check runs only for the same two buttons and only while the electric frame is
         ' enabled. An equal min and max is also rejected.
-        If (ButtonRet = EButtonRet.MET_BTREThe Or ButtonRet = EButtonRet.MET_BTRESAVE) AndAlso _
+        If (ButtonRet = EButtonRet.ButtonNext Or ButtonRet = EButtonRet.ButtonOk) AndAlso _
                 (Me.frmElettricScale.Enabled And Me.m_MinElectricScale.Value >= Me.m_MaxElectricScale.Value) Then
             MsgBox(CWelneRelGlobal.ResourcesString("tmErrorMinMaxScalaElettrica"), MsgBoxStyle.Information)
             Return False

@@ -196,9 +196,9 @@ Public Class FWLinearize
     End Sub
     Protected Overrides Function ValidateData() As Boolean
 
-        ' The ordering check runs only for modify or add. Other button results go straight to the
+        ' The ordering check runs only for OK or Next. Other button results go straight to the
         ' base validation.
-        If (ButtonRet = EButtonRet.butMod) Or (ButtonRet = EButtonRet.butAdd) Then
+        If (ButtonRet = EButtonRet.ButtonOk) Or (ButtonRet = EButtonRet.ButtonNext) Then
             For i As Integer = 1 To m_NumSpezzate.SelectedItem - 1
                 ' This checks only adjacent active pairs. Equal neighbours pass, because only a
                 ' strict decrease is rejected.

@@ -39,8 +39,8 @@ Public Class FWNetworkAddMsgSetup
         Me.InitializeComponent()
         'inserisce qui il codice dopo InitializeComponent()
 
-        m_OperationMode = New CDellaRadioButtonsGroup(Me.frmOperationMode, "optOperationMode")
-        m_SelNetworkAdd = New CDellaRadioButtonsGroup(Me.frmSelNetworkAdd, "optSelNetworkAdd")
+        m_OperationMode = New CTortalorRadioButtonsGroup(Me.frmOperationMode, "optOperationMode")
+        m_SelNetworkAdd = New CTortalorRadioButtonsGroup(Me.frmSelNetworkAdd, "optSelNetworkAdd")
     End Sub
 
 #End Region 'New
@@ -66,14 +66,14 @@ Public Class FWNetworkAddMsgSetup
 
         ' The group option is offered only for the ViewVariable, WriteConfig and ResetCmd actions,
         ' and only when the setup is in ModeGroupInstr.
-        Me.m_OperationMode.EnableOption(CDellaRadioButtonsGroup.eOperationMode.ChangeDeviceSelGroup, _
+        Me.m_OperationMode.EnableOption(CTortalorRadioButtonsGroup.eOperationMode.ChangeDeviceSelGroup, _
                                         (Me.m_Action = EnumVarie.eAction.ViewVariable Or _
                                         Me.m_Action = eAction.WriteConfig Or _
                                          Me.m_Action = eAction.ResetCmd) And _
                                         Me.m_NetworkAddMsgSetup.ModeConfig = CNetworkAddMsgSetup.eModeSetup.ModeGroupInstr)
 
         ' Reusing the current address makes sense only when the setup acts on one device.
-        Me.m_SelNetworkAdd.EnableOption(CDellaRadioButtonsGroup.eSelNetworkAdd.CurrentDevice, _
+        Me.m_SelNetworkAdd.EnableOption(CTortalorRadioButtonsGroup.eSelNetworkAdd.CurrentDevice, _
                                   Me.m_NetworkAddMsgSetup.ModeConfig = CNetworkAddMsgSetup.eModeSetup.OnDevice)
 
     End Sub
@@ -125,18 +125,18 @@ Public Class FWNetworkAddMsgSetup
 
 #Region "   Private "
 
-    Private WithEvents m_OperationMode As CDellaRadioButtonsGroup
-    Private WithEvents m_SelNetworkAdd As CDellaRadioButtonsGroup
+    Private WithEvents m_OperationMode As CTortalorRadioButtonsGroup
+    Private WithEvents m_SelNetworkAdd As CTortalorRadioButtonsGroup
 
     Private Sub m_OperationMode_ChangedValue(ByVal oldValue As Integer, ByVal newValue As Integer) Handles m_OperationMode.ChangedValue
         ' Only one of the single-device address choice and the group frame is enabled at a time.
-        Me.m_SelNetworkAdd.Enabled = Me.m_OperationMode.Value = CDellaRadioButtonsGroup.eOperationMode.ChangeDevice
-        Me.frmTotalInstrGroupNetwork.Enabled = Me.m_OperationMode.Value = CDellaRadioButtonsGroup.eOperationMode.ChangeDeviceSelGroup
+        Me.m_SelNetworkAdd.Enabled = Me.m_OperationMode.Value = CTortalorRadioButtonsGroup.eOperationMode.ChangeDevice
+        Me.frmTotalInstrGroupNetwork.Enabled = Me.m_OperationMode.Value = CTortalorRadioButtonsGroup.eOperationMode.ChangeDeviceSelGroup
     End Sub
 
     Private Sub m_SelNetworkAdd_ChangedValue(ByVal oldValue As Integer, ByVal newValue As Integer) Handles m_SelNetworkAdd.ChangedValue
         ' The address box is still read in GetControlData while it is disabled.
-        Me.m_NetworkAdd.Enabled = Me.m_SelNetworkAdd.Value = CDellaRadioButtonsGroup.eSelNetworkAdd.NewDevice
+        Me.m_NetworkAdd.Enabled = Me.m_SelNetworkAdd.Value = CTortalorRadioButtonsGroup.eSelNetworkAdd.NewDevice
     End Sub
 
     Private Sub m_StartNetworkAddGroup_ChangedValue(ByVal oldValue As Integer, ByVal newValue As Integer) Handles m_StartNetworkAddGroup.ChangedValue

@@ -64,7 +64,7 @@ Public Class FWRangeLSXHSX
             End If
             ' The fields above are written on every exit, but scale limits are recomputed only
             ' when leaving by OK or Next.
-            If (Me.ButtonRet = EButtonRet.RetOK) Or (Me.ButtonRet = EButtonRet.RetNext) Then
+            If (Me.ButtonRet = EButtonRet.ButtonOk) Or (Me.ButtonRet = EButtonRet.ButtonNext) Then
                 .SetScaleLimit()
             End If
         End With

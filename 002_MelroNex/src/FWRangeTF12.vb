@@ -1,21 +1,21 @@
 Public Class FWRangeTF12
     Private m_RangeTF12 As CRangeTF12 = Nothing
-    Private WithEvents m_TFxFunction As CDellaComboBox
-    Private WithEvents m_UnitaIngA As CDellaComboBox
-    Private WithEvents m_UnitaIngB As CDellaComboBox
-    Private m_DigitalInFunction As CDellaRadioButtonsGroup
+    Private WithEvents m_TFxFunction As CTortalorComboBox
+    Private WithEvents m_UnitaIngA As CTortalorComboBox
+    Private WithEvents m_UnitaIngB As CTortalorComboBox
+    Private m_DigitalInFunction As CTortalorRadioButtonsGroup
     Private m_Action As EnumVarie.eAction = EnumVarie.eAction.ViewVariable
 
     Public Sub New()
         MyBase.New()
         InitializeComponent()
-        m_TFxFunction = New CDellaComboBox(cmbTFxFunction)
-        m_UnitaIngA = New CDellaComboBox(cmbUnitaIngA)
+        m_TFxFunction = New CTortalorComboBox(cmbTFxFunction)
+        m_UnitaIngA = New CTortalorComboBox(cmbUnitaIngA)
         m_UnitaIngA.AddRange("optUnitaIng", 0, 5)
-        m_UnitaIngB = New CDellaComboBox(cmbUnitaIngB)
+        m_UnitaIngB = New CTortalorComboBox(cmbUnitaIngB)
         m_UnitaIngB.AddRange("optUnitaIng", 0, 5)
         'Radiobuttons
-        m_DigitalInFunction = New CDellaRadioButtonsGroup(frmDigitalInFunction, "optTF12DigInFunction")
+        m_DigitalInFunction = New CTortalorRadioButtonsGroup(frmDigitalInFunction, "optTF12DigInFunction")
     End Sub
 
     Protected Overrides Sub SetLocalData(ByVal value As CDataWizardBase)
@@ -64,9 +64,9 @@ Public Class FWRangeTF12
             .ImpGiroB = CShort(m_ImpGiroB.Value)
             .UnitaIngB = CShort(m_UnitaIngB.SelectedItem)
             .DigitalInFunction = CShort(m_DigitalInFunction.SelectedItem)
-            ' Scale limits are recomputed only when moving forward or with no button recorded.
+            ' Scale limits are recomputed only when moving forward or confirming.
             ' Going back stores the values without recomputing them.
-            If ButtonRet = EButtonRet.Forward Or ButtonRet = EButtonRet.Undefined Then
+            If ButtonRet = EButtonRet.ButtonNext Or ButtonRet = EButtonRet.ButtonOk Then
                 .SetScaleLimit()
             End If
         End With

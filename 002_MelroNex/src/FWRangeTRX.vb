@@ -55,9 +55,8 @@ Public Class FWRangeTRX
             ElseIf (m_ProbeSelect.SelectedItem = 2) Then
                 .Range = m_RangeRES.SelectedItem
             End If
-            ' Scale limits are recomputed only when the page is confirmed with OK or
-            ' ModifyVariableAndLinkedMenu.
-            If ButtonRet = EButtonRet.OK Or ButtonRet = EButtonRet.ModifyVariableAndLinkedMenu Then .SetScaleLimit()
+            ' Scale limits are recomputed only when the page is confirmed with OK or Next.
+            If ButtonRet = EButtonRet.ButtonOk Or ButtonRet = EButtonRet.ButtonNext Then .SetScaleLimit()
         End With
     End Sub
 

@@ -2,7 +2,7 @@ Partial Public Class InstrProgramDataSet
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableCompatibilityControl = CType(MyBase.Tables("CompatibilityControl"),CompatibilityControlDataTable)
         If (initTable = true) Then
             If (Not (Me.tableCompatibilityControl) Is Nothing) Then

@@ -49,6 +49,22 @@ Partial Public Class InstrProgramDataSet
         End Select
     End Sub
     
+    ''' <summary>The rows of alarm table CAlarm1..4 that belong to program IDProgramma.</summary>
+    Public Function ReadGenericTableCAlarmX(ByVal alarmNum As Short, ByVal IDProgramma As Integer) As Global.System.Data.DataTable
+        Select Case alarmNum
+            Case 1
+                Return m_TableAdapterManager.CAlarm1TableAdapter.GetDataByIDProgramma(IDProgramma)
+            Case 2
+                Return m_TableAdapterManager.CAlarm2TableAdapter.GetDataByIDProgramma(IDProgramma)
+            Case 3
+                Return m_TableAdapterManager.CAlarm3TableAdapter.GetDataByIDProgramma(IDProgramma)
+            Case 4
+                Return m_TableAdapterManager.CAlarm4TableAdapter.GetDataByIDProgramma(IDProgramma)
+            Case Else
+                Throw New Global.System.ArgumentOutOfRangeException("alarmNum", "Non trovata la tabella corrisondente al modulo indicato")
+        End Select
+    End Function
+    
     Public ReadOnly Property GetGenericRowCInOutScale(ByVal scale As Short, ByVal IDProgramma As Integer) As Global.System.Data.DataRow
         Get
             Select Case scale

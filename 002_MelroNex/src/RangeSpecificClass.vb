@@ -2,6 +2,14 @@ Public Class CRangeTF12
     Inherits CScaleDataWizard
     Implements IMemoryMap
 
+    ''' <summary>TFxFunction codes of the counter functions.</summary>
+    Public Enum SubInstrFunction As Short
+        Counter_A = 7
+        Counter_B = 8
+        F_Counter_A = 9
+        F_Counter_B = 10
+    End Enum
+
     Private m_TFxFunction As Short = 0
     Private m_ImpGiroA As Short = 0
     Private m_UnitaIngA As Short = 0
@@ -311,9 +319,9 @@ Public Class CRangeTRX
     Private m_ModInstr As CModInstr = Nothing
 
 
-    Private m_MapE001_E003 As New CMemoryMap(&HE001US, 3, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.GenericTRX, 0)
-    Private m_MapE058 As New CMemoryMap(&HE058US, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.GenericTRX, 0)
-    Private m_MapE06C As New CMemoryMap(&HE06CUS, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.GenericTRX, 0)
+    Private m_MapE001_E003 As New CMemoryMap(&HE001US, 3, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TRX, 0)
+    Private m_MapE058 As New CMemoryMap(&HE058US, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TRX, 0)
+    Private m_MapE06C As New CMemoryMap(&HE06CUS, 1, MemoryMapReadWrite.ReadWrite, CInstrBaseInfo.MainModuleModel.Generic_TRX, 0)
 
     Public Sub New()
         MyBase.New("CRangeTRX")

@@ -43,5 +43,145 @@ Namespace My.Resources
                 resourceCulture = value
             End Set
         End Property
+
+        ' The program's art is not in the sources: every image and icon is the same blank placeholder.
+
+        Friend ReadOnly Property AutomaticDownload() As System.Drawing.Icon
+            Get
+                Return New System.Drawing.Icon(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.ico"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property EditIco() As System.Drawing.Icon
+            Get
+                Return New System.Drawing.Icon(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.ico"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property NewProgIco() As System.Drawing.Icon
+            Get
+                Return New System.Drawing.Icon(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.ico"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property RxEditTxIco() As System.Drawing.Icon
+            Get
+                Return New System.Drawing.Icon(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.ico"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property SendIco() As System.Drawing.Icon
+            Get
+                Return New System.Drawing.Icon(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.ico"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property ReadVarIco() As System.Drawing.Icon
+            Get
+                Return New System.Drawing.Icon(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.ico"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property PrintOptionIco() As System.Drawing.Icon
+            Get
+                Return New System.Drawing.Icon(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.ico"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property LogoApp() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property ElleDor() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property InstrImage() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property ReadVar() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property Import() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property Export() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property NewProg() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property EditProg() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property DelProg() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property InstrRs232() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property InstrProg() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property TotalReset() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property Print() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property PrintOption() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property About() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
+
+        Friend ReadOnly Property Help() As System.Drawing.Bitmap
+            Get
+                Return New System.Drawing.Bitmap(GetType(Resources).Assembly.GetManifestResourceStream("MelroNex.Blank.png"))
+            End Get
+        End Property
     End Module
 End Namespace
