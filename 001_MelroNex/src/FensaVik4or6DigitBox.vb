@@ -307,6 +307,8 @@ Public Class FensaVik4or6DigitBox
 
     ' Corretta ricalcolo internamente della classe
     Protected Overrides Sub OnTextBoxResize(ByVal source As Object, ByVal e As System.EventArgs)
+        ' Mono's UpDownBase lays out its own text box and buttons: resizing them here again never settles.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Return
 
         ' Returns while the inner TextBox has not been assigned yet.
         If m_tb Is Nothing Then Return

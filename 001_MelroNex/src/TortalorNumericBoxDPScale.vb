@@ -269,6 +269,8 @@ Public Class TortalorNumericBoxDPScale
 
   ' Dock TextBox to fill available space
   Protected Overrides Sub OnTextBoxResize(ByVal source As Object, ByVal e As EventArgs)
+    ' Mono's UpDownBase lays out its own text box and buttons: resizing them here again never settles.
+    If Type.GetType("Mono.Runtime") IsNot Nothing Then Return
     ' Esci se non è ancora correttamente inizializzato
     If m_tb Is Nothing Then
       Return
