@@ -69,10 +69,8 @@ Friend Class FProgParameter
 
     Private Sub FProgParameter_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
+        Dim done As Boolean = False
         Try
-            ' Abort is set first so that an early exit or an exception leaves Abort rather than OK.
-            Me.DialogResult = Windows.Forms.DialogResult.Abort
-            Dim done As Boolean = False
             Select Case m_Action
                 Case EnumVarie.eAction.ReadConfig
                     done = RunOnInstrument(AddressOf WorkerReadConfigurationInstr)
@@ -84,16 +82,16 @@ Friend Class FProgParameter
                 Case EnumVarie.eAction.ExportConfig
                     done = ExportConfig()
             End Select
-            If done Then Me.DialogResult = Windows.Forms.DialogResult.OK
 
         Catch ex As Exception
             Trace.WriteLine(ex.Message)
             Trace.WriteLine(ex.StackTrace)
             MsgBox(ResourcesString("tmManagedExceptionSendDBG"), MsgBoxStyle.Exclamation)
         Finally
-            ' The flag must be set before Close, or FormClosing would cancel this close.
+            ' The flag must be set before the result closes the dialog, or FormClosing would cancel
+            ' the close. OK on success, Abort on failure or cancel.
             m_PendingFormClosing = True
-            Me.Close()
+            Me.DialogResult = If(done, Windows.Forms.DialogResult.OK, Windows.Forms.DialogResult.Abort)
         End Try
 
     End Sub

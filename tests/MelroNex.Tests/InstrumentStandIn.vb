@@ -1,0 +1,63 @@
+Imports System.IO
+Imports System.Threading
+
+''' <summary>
+''' Runs stubs/instrument (built by stubs/instrument/build.sh) on a pseudo-terminal pair whose other end is
+''' linked as the serial port name the program opens in the current folder.
+''' </summary>
+Public Class InstrumentStandIn
+    Implements IDisposable
+
+    Private ReadOnly m_Processes As New List(Of Process)
+    Private ReadOnly m_Link As String
+
+    Public Sub New(ByVal mode As String, ByVal port As String, ByVal ParamArray options As String())
+        Dim stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/instrument/bin"))
+        m_Link = Path.Combine(Directory.GetCurrentDirectory(), port)
+        File.Delete(m_Link & ".instrument")
+        m_Processes.Add(Process.Start("socat", String.Format("pty,raw,echo=0,link={0} pty,raw,echo=0,link={0}.instrument", m_Link)))
+        For wait As Integer = 1 To 50
+            If File.Exists(m_Link & ".instrument") Then Exit For
+            Thread.Sleep(100)
+        Next
+        Dim info As New ProcessStartInfo("mono", String.Format("{0}/Instrument.exe {1} {2}.instrument {3}", stubs, mode, m_Link, String.Join(" ", options))) With {.UseShellExecute = False}
+        m_Processes.Add(Process.Start(info))
+        Thread.Sleep(1000)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each p As Process In m_Processes
+            If Not p.HasExited Then p.Kill()
+            p.WaitForExit()
+        Next
+    End Sub
+End Class
+
+''' <summary>Closes the message boxes a dialog shows while it runs and keeps their texts.</summary>
+Public Class MessageBoxCloser
+    Implements IDisposable
+
+    Private WithEvents m_Timer As New Windows.Forms.Timer With {.Interval = 200}
+    Public ReadOnly Texts As New List(Of String)
+
+    Public Sub New()
+        m_Timer.Start()
+    End Sub
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_Timer.Tick
+        For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
+            If f.GetType().Name.Contains("MessageBox") Then
+                Texts.Add(String.Join(" ", AllTexts(f)))
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Private Function AllTexts(ByVal c As Windows.Forms.Control) As IEnumerable(Of String)
+        Return {c.Text}.Concat(c.Controls.Cast(Of Windows.Forms.Control).SelectMany(Function(x) AllTexts(x)))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m_Timer.Dispose()
+    End Sub
+End Class
