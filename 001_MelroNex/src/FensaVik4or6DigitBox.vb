@@ -422,6 +422,9 @@ Public Class FensaVik4or6DigitBox
         Dim digitBefore As Integer
         Dim digitAfter As Integer
         Dim tmpString As String = ""
+        ' Mono does not pass the inner text box's MouseUp and KeyUp on, so the caret is brought back
+        ' onto the number here as well.
+        Recalculate_SelectionStart_SelectionLenght()
         'Il carattere può passare se (in base alla lunghezza della selezione)
         'oppure se otteniamo un numero che sta nel range di valori consentiti.        
         If m_tb.SelectionLength = 0 Then

@@ -424,6 +424,9 @@ Public Class TortalorNumericBoxDPScale
   Private Function VerifyNewValue(ByVal KeyChar As Char) As Boolean
 
     Dim NewstringOrigin As String = ""
+    ' Mono does not pass the inner text box's MouseUp and KeyUp on, so the caret is brought back
+    ' onto the number here as well.
+    Recalculate_SelectionStart_SelectionLenght()
 
     'calcola la nuova stringa NewstringOrigin e
     If m_tb.SelectionLength = 0 Then
