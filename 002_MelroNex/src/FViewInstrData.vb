@@ -445,6 +445,8 @@ Public Class FViewInstrData
 #Region "Inizializza DataGridView (aggiunge le righe (strumenti))"
     ' Removing the network tab makes the single tab the only page.
     If m_Connect.NetworkAddMsg.OperationMode = OperationMode.SingleAddr Then
+      ' The single tab is selected first: Mono shows no page after the selected one is removed.
+      tsVariable.SelectedIndex = 1
       tsVariable.TabPages.Remove(tsVariable.TabPages(0))
     Else
       'Modalit?? rete -> OperationMode.GroupNetwork
