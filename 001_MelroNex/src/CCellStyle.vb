@@ -317,7 +317,25 @@ Implements ICloneable
                 rect.Size -= New Size(.FrameSize, .FrameSize)
             End If
 
-            g.DrawString(.Text, New Font(.FontName, CSng(.FontSize), .FontStyle), New SolidBrush(.FontColor), CType(rect, System.Drawing.RectangleF), .TextFormat)
+            ' Mono drops text on a printer page when it is laid out in a rectangle, places it in
+            ' points while the page unit is 1/100 inch and ignores line breaks. So each line is
+            ' aligned in the rectangle here and drawn from its top-left point.
+            Dim font As New Font(.FontName, CSng(.FontSize), .FontStyle)
+            Dim lines As String() = .Text.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
+            Dim lineHeight As Single = g.MeasureString("X", font).Height
+            Dim top As Single = rect.Top
+            If .TextFormat.LineAlignment = StringAlignment.Center Then top += (rect.Height - lineHeight * lines.Length) / 2
+            If .TextFormat.LineAlignment = StringAlignment.Far Then top += rect.Height - lineHeight * lines.Length
+            Dim toPoints As Single = 1
+            If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso g.PageUnit = GraphicsUnit.Display AndAlso g.DpiX > 100 Then toPoints = 0.72F
+            For Each line As String In lines
+                Dim left As Single = rect.Left
+                Dim lineWidth As Single = g.MeasureString(line, font).Width
+                If .TextFormat.Alignment = StringAlignment.Center Then left += (rect.Width - lineWidth) / 2
+                If .TextFormat.Alignment = StringAlignment.Far Then left += rect.Width - lineWidth
+                g.DrawString(line, font, New SolidBrush(.FontColor), left * toPoints, top * toPoints)
+                top += lineHeight
+            Next
 
         End With
 

@@ -60,6 +60,33 @@ Public Class CDataWizardBase
     Return New List(Of String)
   End Function
 
+  ''' <summary>
+  ''' The first three cells of a printed page table: its title and the two column titles. Name and
+  ''' value pairs follow them.
+  ''' </summary>
+  Protected Shared Function PrintTableTitle(title As String) As String()
+    Return New String() {title, ResourcesString("tmPrintColumnParameter"), ResourcesString("tmPrintColumnValue")}
+  End Function
+
+  ''' <summary>
+  ''' The text that list baseName000 .. baseName(count-1) shows for the item with ID value.
+  ''' </summary>
+  Protected Shared Function PrintListItem(baseName As String, count As Integer, value As Integer) As String
+    For Each item As CListControlItem In ResourcesToControlItem(baseName, 0, count - 1)
+      If item.ItemID = value Then Return item.ItemText
+    Next
+    Return value.ToString
+  End Function
+
+  ''' <summary>
+  ''' A stored value shown with the decimal point index dp, as the page's boxes show it.
+  ''' </summary>
+  Protected Shared Function PrintScaled(value As Integer, dp As Integer) As String
+    Dim fts As New CFloatToIntDPScale(4)
+    fts.IntDPScale(value, dp)
+    Return fts.ToString
+  End Function
+
   Public Overridable Function IsEqual(obj As CDataWizardBase) As Boolean
     Return True
   End Function

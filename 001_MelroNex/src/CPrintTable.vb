@@ -472,12 +472,10 @@ Partial Public Class CPrintTable
             Do
                 'ciclo lo scorrimento per multicolonna
                 For idxLV = 1 To m_drm.MultiColumns
-                    ' Except when MultiColumns is 2, every block after the first starts
-                    ' RecordStampati values after the previous one.
+                    ' Every block after the first starts RecordStampati values after the
+                    ' previous one.
                     If idxLV <> 1 Then
-                        If Not (m_drm.MultiColumns = 2 And idxLV = 2) Then
-                            i += RecordStampati
-                        End If
+                        i += RecordStampati
                     End If
 
                     For j = 1 To m_drm.Columns

@@ -723,6 +723,18 @@ Public Class CAlarm
     ' Restituisce l'oggetto che implementa una coppia di valori da stampare
     Public Overrides Function GetTableToPrint() As List(Of String)
         Dim ListaValori As List(Of String) = MyBase.GetTableToPrint
+        ListaValori.AddRange(PrintTableTitle(String.Format(CWelneRelGlobal.ResourcesString("tmCaptionAlarm"), ClassName.Substring(ClassName.Length - 1))))
+        ListaValori.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWAlarm.frmChannel.Text"), PrintListItem("optChannel", 2, Channel),
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label1.Text"), MinAlarmScale.ToString,
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label2.Text"), MaxAlarmScale.ToString,
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label3.Text"), AlarmSetPoint.ToString,
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label4.Text"), Isteresi.ToString,
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label5.Text"), RitAttivazione.ToString,
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label6.Text"), RitDisattivazione.ToString,
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label7.Text"), PrintListItem("optAlarmType", 6, AlarmType),
+            CWelneRelGlobal.ResourcesString("FWAlarm.frmRelayStatus.Text"), PrintListItem("optRelayStatus", 2, RelayStatus),
+            CWelneRelGlobal.ResourcesString("FWAlarm.frmAlarmDisplayColor.Text"), PrintListItem("optAlarmDisplayColor", 4, AlarmColor)})
 
         Return ListaValori
 

@@ -275,6 +275,12 @@ Public Class CAnalogOut : Inherits CScaleDataWizard : Implements IMemoryMap
 
     Public Overrides Function GetTableToPrint() As List(Of String)
         Dim sCmd As List(Of String) = MyBase.GetTableToPrint()
+        sCmd.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWAnalogOut.lblTitle.Text")))
+        sCmd.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWAnalogOut.frmChannel.Text"), PrintListItem("optChannel", 2, Channel),
+            CWelneRelGlobal.ResourcesString("FWAnalogOut.Label1.Text"), PrintScaled(MinOut, 4),
+            CWelneRelGlobal.ResourcesString("FWAnalogOut.Label2.Text"), PrintScaled(MaxOut, 4),
+            CWelneRelGlobal.ResourcesString("FWAnalogOut.frmTypeSignalOut.Text"), PrintListItem("optTypeSignalOut", 2, TypeSignalOut)})
         Return sCmd
     End Function
 #End Region

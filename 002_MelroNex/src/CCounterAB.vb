@@ -461,8 +461,13 @@ Public Class CCounterAB
 
 #Region "Stampa"
     Public Overrides Function GetTableToPrint() As System.Collections.Generic.List(Of String)
-        ' The printed table holds only the base rows, with no counter fields added.
         Dim TableToPrint As List(Of String) = MyBase.GetTableToPrint
+        TableToPrint.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWCounterAB.lblTitle.Text")))
+        TableToPrint.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWCounterAB.Label5.Text"), PrintScaled(MinElectricScale, ElectricDigitalPoint),
+            CWelneRelGlobal.ResourcesString("FWCounterAB.Label4.Text"), PrintScaled(MaxElectricScale, ElectricDigitalPoint),
+            CWelneRelGlobal.ResourcesString("FWCounterAB.frmCounterAPulseWeight.Text") & " - " & CWelneRelGlobal.ResourcesString("FWCounterAB.Label1.Text"), PrintScaled(CounterAPulseWeight, CounterADigitalPoint),
+            CWelneRelGlobal.ResourcesString("FWCounterAB.frmCounterBPulseWeight.Text") & " - " & CWelneRelGlobal.ResourcesString("FWCounterAB.Label3.Text"), PrintScaled(CounterBPulseWeight, CounterBDigitalPoint)})
         Return TableToPrint
     End Function
 #End Region

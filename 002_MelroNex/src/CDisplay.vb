@@ -381,8 +381,11 @@ Public Class CDisplay
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Overrides Function GetTableToPrint() As System.Collections.Generic.List(Of String)
-        ' Adds no rows beyond the base table.
         GetTableToPrint = MyBase.GetTableToPrint()
-        '
+        GetTableToPrint.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWDisplay.lblTitle.Text")))
+        GetTableToPrint.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWDisplay.frmDisplayDigit.Text"), PrintListItem("optDisplayDigit", 2, DisplayDigit),
+            CWelneRelGlobal.ResourcesString("FWDisplay.frmDisplayColor.Text"), PrintListItem("optDisplayColor", 3, DisplayColor),
+            CWelneRelGlobal.ResourcesString("FWDisplay.frmPassword.Text"), Password.ToString})
     End Function
 End Class

@@ -291,8 +291,10 @@ Public Class CFiltroDigitale
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Overrides Function GetTableToPrint() As System.Collections.Generic.List(Of String)
-        ' Adds no rows beyond the base table.
         GetTableToPrint = MyBase.GetTableToPrint()
-        '
+        GetTableToPrint.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWFiltroDigitale.lblTitle.Text")))
+        GetTableToPrint.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWFiltroDigitale.Label4.Text"), Campo.ToString,
+            CWelneRelGlobal.ResourcesString("FWFiltroDigitale.Label5.Text"), Coeff.ToString})
     End Function
 End Class

@@ -811,6 +811,13 @@ Public Class CInOutScale
         Dim ltp As List(Of String)
 
         ltp = MyBase.GetTableToPrint()
+        ltp.AddRange(PrintTableTitle(String.Format(CWelneRelGlobal.ResourcesString("tmCaptionInOutScaleUDM"), If(ClassName = "CInOutScale", "", CWelneRelGlobal.ResourcesString("tmCanaleF")))))
+        ltp.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWInOutScale.Label4.Text"), PrintScaled(MinElectricScale, ElectricDigitalPoint),
+            CWelneRelGlobal.ResourcesString("FWInOutScale.Label5.Text"), PrintScaled(MaxElectricScale, ElectricDigitalPoint),
+            CWelneRelGlobal.ResourcesString("tmValoreMinUDM"), PrintScaled(MinMeasureScale, MeasureDigitalPoint),
+            CWelneRelGlobal.ResourcesString("tmValoreMaxUDM"), PrintScaled(MaxMeasureScale, MeasureDigitalPoint),
+            CWelneRelGlobal.ResourcesString("FWInOutScale.frmLinearizzazione.Text"), PrintListItem("optLinearize", 2, Linearizzazione)})
 
         Return ltp
     End Function

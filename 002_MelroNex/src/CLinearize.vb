@@ -387,6 +387,12 @@ Public Class CLinearize
     ''' </summary>
     Public Overrides Function GetTableToPrint() As System.Collections.Generic.List(Of String)
         Dim tmpList = MyBase.GetTableToPrint()
+        tmpList.AddRange(PrintTableTitle(String.Format(CWelneRelGlobal.ResourcesString("tmCaptionLinearize"), If(ClassName = "CLinearize", "", CWelneRelGlobal.ResourcesString("tmCanaleF")))))
+        tmpList.AddRange(New String() {CWelneRelGlobal.ResourcesString("FWLinearize.Label5.Text"), NumSpezzate.ToString})
+        For i As Integer = 0 To NumSpezzate - 1
+            tmpList.AddRange(New String() {String.Format("{0} {1}", CWelneRelGlobal.ResourcesString("FWLinearize.Label1.Text"), i + 1), CoordinateIn(i).ToString, _
+                                           String.Format("{0} {1}", CWelneRelGlobal.ResourcesString("FWLinearize.Label2.Text"), i + 1), CoordinateOut(i).ToString})
+        Next
 
         Return tmpList
     End Function

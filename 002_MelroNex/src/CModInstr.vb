@@ -399,6 +399,13 @@ Public Class CModInstr
 
     Public Overrides Function GetTableToPrint() As System.Collections.Generic.List(Of String)
         Dim TableToPrint As List(Of String) = MyBase.GetTableToPrint()
+        TableToPrint.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWModInstr.lblTitle.Text")))
+        TableToPrint.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWModInstr.Label1.Text"), NomeProgramma,
+            CWelneRelGlobal.ResourcesString("FWModInstr.frmModInstr.Text"), PrintListItem("optModInstr", 4, ModelloStrumento),
+            CWelneRelGlobal.ResourcesString("FWModInstr.frmSlotA.Text"), PrintListItem("optSlotA", 6, SlotA),
+            CWelneRelGlobal.ResourcesString("FWModInstr.frmSlotB.Text"), PrintListItem("optSlotB", 4, SlotB),
+            CWelneRelGlobal.ResourcesString("FWModInstr.frmSlotC.Text"), PrintListItem("optSlotC", 5, SlotC)})
 
         Return TableToPrint
     End Function

@@ -297,6 +297,12 @@ Public Class CRangeLSXHSX
 
     Public Overrides Function GetTableToPrint() As List(Of String)
         Dim TableToPrint As List(Of String) = MyBase.GetTableToPrint()
+        TableToPrint.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.lblTitle.Text")))
+        TableToPrint.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmMeasureType.Text"), PrintListItem("optMeasureType", 2, MeasureType),
+            CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmIntegrationTime.Text"), PrintListItem("optIntegrationTime", 2, IntegrationTime),
+            If(ModInstr.InstrBaseInfo.IsHSX, CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmRangeHSX.Text"), CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmRangeLSXLSE.Text")), PrintListItem(If(ModInstr.InstrBaseInfo.IsHSX, "optRangeHSX", "optRangeLSXLSE"), 6, Range),
+            CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmDigitalInFunction.Text"), PrintListItem("optDigitalInFunction", 3, DigitalInFunction)})
 
         Return TableToPrint
     End Function

@@ -241,6 +241,10 @@ Public Class CSerialComm
         Dim ListCommand As List(Of String)
 
         ListCommand = MyBase.GetTableToPrint()
+        ListCommand.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWSerialComm.lblTitle.Text")))
+        ListCommand.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWSerialComm.frmRS485NetwokAdd.Text"), NetworkAdd.ToString,
+            CWelneRelGlobal.ResourcesString("FWSerialComm.frmRS485BaudRate.Text"), PrintListItem("optRS485BaudRate", 4, BaudRate)})
 
         Return ListCommand
     End Function

@@ -168,7 +168,6 @@ Partial Class FMain
         Me.tsPrintProg.Name = "tsPrintProg"
         Me.tsPrintProg.Size = New System.Drawing.Size(36, 36)
         Me.tsPrintProg.Text = "ToolStripButton2"
-        Me.tsPrintProg.Visible = False
         '
         'tsPrintOption
         '
@@ -178,7 +177,6 @@ Partial Class FMain
         Me.tsPrintOption.Name = "tsPrintOption"
         Me.tsPrintOption.Size = New System.Drawing.Size(36, 36)
         Me.tsPrintOption.Text = "ToolStripButton2"
-        Me.tsPrintOption.Visible = False
         '
         'ToolStripSeparator3
         '

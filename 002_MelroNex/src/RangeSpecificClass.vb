@@ -303,6 +303,14 @@ Public Class CRangeTF12
 
     Public Overrides Function GetTableToPrint() As System.Collections.Generic.List(Of String)
         Dim table As List(Of String) = MyBase.GetTableToPrint()
+        table.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWRangeTF12.lblTitle.Text")))
+        table.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWRangeTF12.frmTFxFunction.Text"), PrintListItem("optTFxFunction", If(ModInstr.InstrBaseInfo.IsUDM60, 11, 7), TFxFunction),
+            CWelneRelGlobal.ResourcesString("FWRangeTF12.frmCounterA.Text") & " - " & CWelneRelGlobal.ResourcesString("FWRangeTF12.Label5.Text"), ImpGiroA.ToString,
+            CWelneRelGlobal.ResourcesString("FWRangeTF12.frmCounterA.Text") & " - " & CWelneRelGlobal.ResourcesString("FWRangeTF12.Label6.Text"), PrintListItem("optUnitaIng", 6, UnitaIngA),
+            CWelneRelGlobal.ResourcesString("FWRangeTF12.frmCounterB.Text") & " - " & CWelneRelGlobal.ResourcesString("FWRangeTF12.Label2.Text"), ImpGiroB.ToString,
+            CWelneRelGlobal.ResourcesString("FWRangeTF12.frmCounterB.Text") & " - " & CWelneRelGlobal.ResourcesString("FWRangeTF12.Label3.Text"), PrintListItem("optUnitaIng", 6, UnitaIngB),
+            CWelneRelGlobal.ResourcesString("FWRangeTF12.frmDigitalInFunction.Text"), PrintListItem("optTF12DigInFunction", 5, DigitalInFunction)})
 
         Return table
     End Function
@@ -604,6 +612,12 @@ Public Class CRangeTRX
 
     Public Overrides Function GetTableToPrint() As System.Collections.Generic.List(Of String)
         Dim table As List(Of String) = MyBase.GetTableToPrint()
+        table.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWRangeTRX.lblTitle.Text")))
+        table.AddRange(New String() { _
+            CWelneRelGlobal.ResourcesString("FWRangeTRX.frmProbeSelect.Text"), PrintListItem("optProbeSelect", 3, ProbeSelect),
+            CWelneRelGlobal.ResourcesString("FWRangeTRX.frmCJC.Text"), PrintListItem("optCJC", 2, CJC),
+            CWelneRelGlobal.ResourcesString(New String() {"FWRangeTRX.frmRangeTC.Text", "FWRangeTRX.frmRangeRTD.Text", "FWRangeTRX.frmRangeRES.Text"}(ProbeSelect)), PrintListItem(New String() {"optRangeTC", "optRangeRTD", "optRangeRES"}(ProbeSelect), 6, Range),
+            CWelneRelGlobal.ResourcesString("FWRangeTRX.frmDigitalInFunction.Text"), PrintListItem("optDigitalInFunction", 3, DigitalInFunction)})
 
         Return table
     End Function
