@@ -65,25 +65,27 @@ Friend Class FAuxProgParameter
 
     Private Sub FProgParameter_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
+        ' Abort unless the job ends well, so that an early exit or an exception leaves Abort rather
+        ' than OK. It is set only when the job is over: Mono closes a modal dialog whose result
+        ' is set while the job still pumps messages.
+        Dim result As DialogResult = Windows.Forms.DialogResult.None
         Try
             Select Case m_Action
                 Case EnumVarie.eAction.ReadConfig
 
-                    ' Abort is set first so that an early exit or an exception leaves Abort rather
-                    ' than OK.
-                    Me.DialogResult = Windows.Forms.DialogResult.Abort
+                    result = Windows.Forms.DialogResult.Abort
                     If ReadConfigurationInstr() = False Then
                         Exit Sub
                     End If
-                    Me.DialogResult = Windows.Forms.DialogResult.OK
+                    result = Windows.Forms.DialogResult.OK
 
                 Case EnumVarie.eAction.WriteConfig
 
-                    Me.DialogResult = Windows.Forms.DialogResult.Abort
+                    result = Windows.Forms.DialogResult.Abort
                     If WriteConfigurationInstr() = False Then
                         Exit Sub
                     End If
-                    Me.DialogResult = Windows.Forms.DialogResult.OK
+                    result = Windows.Forms.DialogResult.OK
             End Select
 
         Catch ex As Exception
@@ -96,7 +98,9 @@ Friend Class FAuxProgParameter
 
             ' The flag must be set before Close, or FormClosing would cancel this close.
             m_PendingFormClosing = True
-            Me.Close()
+            ' A result closes the dialog by itself; Close would turn it into Cancel on Mono.
+            Me.DialogResult = result
+            If result = Windows.Forms.DialogResult.None Then Me.Close()
         End Try
 
     End Sub
