@@ -33,7 +33,7 @@ Public Class InstrumentStandIn
     End Sub
 End Class
 
-''' <summary>Closes the message boxes a dialog shows while it runs and keeps their texts.</summary>
+''' <summary>Answers the message boxes and print dialogs shown while it runs and keeps their texts.</summary>
 Public Class MessageBoxCloser
     Implements IDisposable
 
@@ -46,15 +46,23 @@ Public Class MessageBoxCloser
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_Timer.Tick
         For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
-            If f.GetType().Name.Contains("MessageBox") Then
+            If f.GetType().Name.Contains("MessageBox") OrElse f.GetType().Name.Contains("PrintDialog") Then
                 Texts.Add(String.Join(" ", AllTexts(f)))
-                f.Close()
+                Dim button As Windows.Forms.Button = AllControls(f).OfType(Of Windows.Forms.Button).FirstOrDefault(Function(b) b.Text = Answer OrElse b.Text = "OK")
+                If button IsNot Nothing Then button.PerformClick() Else f.Close()
             End If
         Next
     End Sub
 
+    ''' <summary>The button pressed where a message box asks; OK is pressed where there is no such button.</summary>
+    Public Property Answer As String = "Yes"
+
+    Private Function AllControls(ByVal c As Windows.Forms.Control) As IEnumerable(Of Windows.Forms.Control)
+        Return {c}.Concat(c.Controls.Cast(Of Windows.Forms.Control).SelectMany(Function(x) AllControls(x)))
+    End Function
+
     Private Function AllTexts(ByVal c As Windows.Forms.Control) As IEnumerable(Of String)
-        Return {c.Text}.Concat(c.Controls.Cast(Of Windows.Forms.Control).SelectMany(Function(x) AllTexts(x)))
+        Return AllControls(c).Select(Function(x) x.Text)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
