@@ -95,3 +95,49 @@ Public Class DatabaseTests
         End Using
     End Sub
 End Class
+
+Public Class UpgradeTests
+    Public Sub New()
+        TestProgram.Start()
+    End Sub
+
+    Private Shared Function Sql(ByVal file As String, ByVal text As String) As Object
+        Using cnx As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
+            cnx.Open()
+            Return New Mono.Data.Sqlite.SqliteCommand(text, cnx).ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>The program's start-up handler, which checks the database version and upgrades it.</summary>
+    Private Shared Sub StartProgram()
+        Dim app As Object = Activator.CreateInstance(GetType(CGestioneProgrammi).Assembly.GetType("MelroNex.My.MyApplication"), True)
+        Dim args As New Microsoft.VisualBasic.ApplicationServices.StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)(New List(Of String)))
+        app.GetType().GetMethod("MyApplication_Startup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(app, New Object() {Nothing, args})
+    End Sub
+
+    <Fact>
+    Public Sub OldDatabasesAreUpgradedOnceAtStart()
+        Dim cfg As String = IO.Path.Combine(TestProgram.Folder, "InstrProgram.cfg")
+        IO.File.Copy(cfg, cfg & ".bak", True)
+        Try
+            ' A database of the VB6 program: no version table, digital points stored the old way.
+            Sql(cfg, "DROP TABLE CompatibilityControl")
+            Sql(cfg, "UPDATE CInOutScale SET m_ElectricDigitalPoint = 3 WHERE IDProgramma = 2")
+            StartProgram()
+            StartProgram()
+            Assert.Equal(10000L, CLng(Sql(cfg, "SELECT m_VersionMyDB FROM CompatibilityControl")))
+            Assert.Equal(1L, CLng(Sql(cfg, "SELECT COUNT(*) FROM CompatibilityControl")))
+            Assert.Equal(2L, CLng(Sql(cfg, "SELECT m_ElectricDigitalPoint FROM CInOutScale WHERE IDProgramma = 2")))
+
+            ' A base database: the version table is there but empty.
+            Sql(cfg, "DELETE FROM CompatibilityControl")
+            Sql(cfg, "UPDATE CInOutScale SET m_ElectricDigitalPoint = 1 WHERE IDProgramma = 2")
+            StartProgram()
+            StartProgram()
+            Assert.Equal(1L, CLng(Sql(cfg, "SELECT COUNT(*) FROM CompatibilityControl")))
+            Assert.Equal(4L, CLng(Sql(cfg, "SELECT m_ElectricDigitalPoint FROM CInOutScale WHERE IDProgramma = 2")))
+        Finally
+            IO.File.Copy(cfg & ".bak", cfg, True)
+        End Try
+    End Sub
+End Class

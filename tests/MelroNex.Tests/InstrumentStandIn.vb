@@ -46,7 +46,7 @@ Public Class MessageBoxCloser
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_Timer.Tick
         For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
-            If f.GetType().Name.Contains("MessageBox") OrElse f.GetType().Name.Contains("PrintDialog") Then
+            If f.GetType().Name.Contains("MessageBox") OrElse f.GetType().Name = "DialogForm" Then
                 Texts.Add(String.Join(" ", AllTexts(f)))
                 Dim button As Windows.Forms.Button = AllControls(f).OfType(Of Windows.Forms.Button).FirstOrDefault(Function(b) b.Text = Answer OrElse b.Text = "OK")
                 If button IsNot Nothing Then button.PerformClick() Else f.Close()
@@ -61,8 +61,10 @@ Public Class MessageBoxCloser
         Return {c}.Concat(c.Controls.Cast(Of Windows.Forms.Control).SelectMany(Function(x) AllControls(x)))
     End Function
 
+    ' Mono's message box paints its text, which it keeps in a field of the form.
     Private Function AllTexts(ByVal c As Windows.Forms.Control) As IEnumerable(Of String)
-        Return AllControls(c).Select(Function(x) x.Text)
+        Dim fields = c.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String))
+        Return AllControls(c).Select(Function(x) x.Text).Concat(fields.Select(Function(f) CStr(f.GetValue(c))))
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -6,7 +6,7 @@ Public Class TransferTests
         TestProgram.Start()
     End Sub
 
-    Private Shared Function SaveLsxProgram() As Integer
+    Friend Shared Function SaveLsxProgram() As Integer
         Dim id As Integer = TestProgram.CreateNewIDProgramma()
         Dim g As New CGestioneProgrammi
         g.ModInstr.NomeProgramma = "LSX " & id
@@ -22,7 +22,7 @@ Public Class TransferTests
         Return id
     End Function
 
-    Private Shared Function RunDialog(ByVal dialog As Form) As DialogResult
+    Friend Shared Function RunDialog(ByVal dialog As Form) As DialogResult
         Using dialog
             dialog.ShowDialog()
             Return dialog.DialogResult

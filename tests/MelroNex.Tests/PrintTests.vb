@@ -1,0 +1,45 @@
+Imports System.IO
+
+Public Class PrintTests
+    Public Sub New()
+        TestProgram.Start()
+    End Sub
+
+    ''' <summary>Text of the PDF that the CUPS-PDF queue (.ci/start-printer) writes after action.</summary>
+    Private Shared Function PrintedText(ByVal action As Action) As String
+        Dim folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(folder)
+        Dim before As Integer = Directory.GetFiles(folder, "*.pdf").Length
+        Using New MessageBoxCloser With {.Answer = "OK"}
+            action()
+        End Using
+        For wait As Integer = 1 To 60
+            If Directory.GetFiles(folder, "*.pdf").Length > before Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Threading.Thread.Sleep(1000)
+        Dim pdf As String = Directory.GetFiles(folder, "*.pdf").OrderBy(Function(f) File.GetLastWriteTime(f)).Last()
+        Using text As Process = Process.Start(New ProcessStartInfo("pdftotext", String.Format("-layout ""{0}"" -", pdf)) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return text.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub PrintedProgramShowsItsPagesValuesAndTheChosenOptions()
+        Dim id As Integer = TransferTests.SaveLsxProgram()
+        Dim options As New COption With {.PrintPageNumber = True, .PrintNotePiePagina = True, .NotePiePagina1 = "Footnote one", .NotePiePagina2 = "Footnote two"}
+        options.SaveData("")
+        Dim printed As String = PrintedText(Sub() Call New CGestioneProgrammi().PrintProgramma(id))
+        Assert.Contains("LSX " & id, printed)
+        Assert.Contains(CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.lblTitle.Text"), printed)
+        Assert.Contains("1500", printed)
+        Assert.Contains("Footnote two", printed)
+        Assert.Contains("1/", printed)
+        ' A TF page does not apply to an LSX instrument.
+        Assert.DoesNotContain(CWelneRelGlobal.ResourcesString("FWRangeTF12.lblTitle.Text"), printed)
+
+        options.PrintNotePiePagina = False
+        options.SaveData("")
+        Assert.DoesNotContain("Footnote two", PrintedText(Sub() Call New CGestioneProgrammi().PrintProgramma(id)))
+    End Sub
+End Class
