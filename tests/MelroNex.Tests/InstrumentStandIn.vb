@@ -27,7 +27,12 @@ Public Class InstrumentStandIn
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each p As Process In m_Processes
-            If Not p.HasExited Then p.Kill()
+            Try
+                p.Kill()
+            Catch ex As ComponentModel.Win32Exception
+                ' It had already ended.
+            Catch ex As InvalidOperationException
+            End Try
             p.WaitForExit()
         Next
     End Sub
