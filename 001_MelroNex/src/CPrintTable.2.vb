@@ -4,6 +4,9 @@ Partial Public Class CPrintTable
 
     Public Sub New()
         m_PrintDocument = New Printing.PrintDocument
+        ' Half-inch margins leave room for the 7.08 inch wide document header and tables on A4 and
+        ' Letter paper.
+        m_PrintDocument.DefaultPageSettings.Margins = New Printing.Margins(50, 50, 50, 50)
         m_PrintDialogue = New PrintDialog
         m_PrintDialogue.Document = m_PrintDocument
         m_PrintPreviewDialog = New PrintPreviewDialog
