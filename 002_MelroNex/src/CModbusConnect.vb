@@ -21,10 +21,10 @@ Public Class CModbusConnect
         SingleAdd = CNetworkAddMsgSetup.eModeSetup.OnDevice
         GroupAdd = CNetworkAddMsgSetup.eModeSetup.ModeGroupInstr
     End Enum
-    ' CNetworkAddMsgSetup.OperationMode.
+    ' CNetworkAddMsgSetup.OperationMode, as the network page sets it.
     Private Enum OperativeMode
-        Normal = 0
-        Recipe = 1
+        Normal = CTortalorRadioButtonsGroup.eOperationMode.ChangeDevice
+        Recipe = CTortalorRadioButtonsGroup.eOperationMode.ChangeDeviceSelGroup
     End Enum
     '
     ' Variabili per eseguire il callBack dell'avanzamento delle operazioni

@@ -11,8 +11,8 @@ Module EnumVarie
 
     ''' <summary>TFxFunction codes of the counter functions (CRangeTF12.SubInstrFunction).</summary>
     Public Enum eTF16Func As Short
-        TFCountBTotalGlossRate = 7
-        TFCountAModAceleration = 8
+        TFCountBTotalGlossRate = CRangeTF12.SubInstrFunction.Counter_A
+        TFCountAModAceleration = CRangeTF12.SubInstrFunction.Counter_B
     End Enum
 
     ''' <summary>DPScaleFixed index: 5 = no decimals.</summary>

@@ -18,10 +18,10 @@ Public Class FViewInstrData
     Positiv = CElettricVariable.eValueStatus.EEEEPos
     Negativ = CElettricVariable.eValueStatus.EEEENeg
   End Enum
-  ' CNetworkAddMsgSetup.OperationMode.
+  ' CNetworkAddMsgSetup.OperationMode, as the network page sets it.
   Private Enum OperationMode
-    SingleAddr = 0
-    GroupNetwork = 1
+    SingleAddr = CTortalorRadioButtonsGroup.eOperationMode.ChangeDevice
+    GroupNetwork = CTortalorRadioButtonsGroup.eOperationMode.ChangeDeviceSelGroup
   End Enum
   ''' <summary>
   ''' Serves both as the pause in milliseconds after each read step and as the progress bar maximum
