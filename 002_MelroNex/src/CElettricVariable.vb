@@ -147,8 +147,12 @@ Public Class CElettricVariable : Implements IMemoryMap
         ' IsUDM60 from the stored reference.
         m_InstrInfo = CType(ibi, CInstrInfo)
 
-        ' This class only ever sets ValidMap to True, and GetMap decodes every map so flagged.
-        ' If both families pass, the second block in GetMap overwrites App0.
+        ' Every flag is cleared first, so the maps of the instrument read before (one object serves
+        ' every address) are not decoded; GetMap decodes every map flagged below. If both families
+        ' pass, the second block in GetMap overwrites App0.
+        For Each Map As CMemoryMap In {m_MapE008, m_Map3001, m_Map3005, m_Map1000_1003, m_Map100D, m_Map2014, m_Map201E, m_Map201Ebis, m_Map2024}
+            Map.ValidMap = False
+        Next
         If m_MapE008.VerifyCompatibility(ibi) = True Then
             m_MapE008.ValidMap = True
             m_Map3001.ValidMap = True

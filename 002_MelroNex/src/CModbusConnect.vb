@@ -277,7 +277,10 @@ Public Class CModbusConnect
             m_Rs232.ByteToReceive = m_Frame.BytesToReceive
             m_Rs232.StartTxRx()
             Do Until m_Rs232.TxRxInProgress = False
-                Application.DoEvents()
+                ' Mono: a worker thread's DoEvents competes with the UI thread for the X events
+                ' and can hang the program, so only the UI thread (where the exchange's end is
+                ' posted) runs DoEvents here; elsewhere the end comes from the thread pool.
+                If TypeOf Threading.SynchronizationContext.Current Is WindowsFormsSynchronizationContext Then Application.DoEvents() Else Threading.Thread.Sleep(1)
             Loop
             m_Frame.ReceivedFrame = m_Rs232.FrameRx
             '
@@ -444,7 +447,8 @@ Public Class CModbusConnect
     Private Sub DumpMemory(ByVal s As String, ByRef ab() As Byte, ByVal StartAdd As Short, ByVal nWord As Short)
     End Sub
     ''' <summary>
-    ''' Sends the frame and blocks until the exchange ends, with DoEvents keeping the UI alive.
+    ''' Sends the frame and blocks until the exchange ends, with DoEvents keeping the UI alive
+    ''' when it runs on the UI thread.
     ''' Frame.ReceivedFrame is filled even when the exchange failed.
     ''' </summary>
     Private Function StartModbusRequest(ByVal Frame As CFrameModbus) As Boolean
@@ -453,7 +457,8 @@ Public Class CModbusConnect
         m_Rs232.StartTxRx()
         ' 
         Do Until m_Rs232.TxRxInProgress = False
-            Application.DoEvents()
+            ' Mono: DoEvents only on the UI thread (see CommunicationTest).
+            If TypeOf Threading.SynchronizationContext.Current Is WindowsFormsSynchronizationContext Then Application.DoEvents() Else Threading.Thread.Sleep(1)
         Loop
         Frame.ReceivedFrame = m_Rs232.FrameRx
         If (HandleCommunicationError()) Then

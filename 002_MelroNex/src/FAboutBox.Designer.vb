@@ -44,7 +44,8 @@ Partial Class FAboutBox
         '
         Me.cmdOK.Location = New System.Drawing.Point(244, 298)
         Me.cmdOK.Name = "cmdOK"
-        Me.cmdOK.Size = New System.Drawing.Size(84, 25)
+        ' Mono: the form's scaling makes the button too low for Mono to draw its text (25 drew none).
+        Me.cmdOK.Size = New System.Drawing.Size(84, 27)
         Me.cmdOK.TabIndex = 1
         Me.cmdOK.Text = "Button1"
         Me.cmdOK.UseVisualStyleBackColor = True
@@ -90,7 +91,8 @@ Partial Class FAboutBox
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(159, 11)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(383, 27)
+        ' Mono: the form's scaling makes the label too low for Mono to draw its text (27 drew none).
+        Me.Label1.Size = New System.Drawing.Size(383, 33)
         Me.Label1.TabIndex = 4
         Me.Label1.Text = "WM3040Soft"
         '

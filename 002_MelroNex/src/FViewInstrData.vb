@@ -197,6 +197,8 @@ Public Class FViewInstrData
       If ReadInstrInfo(CShort(m_NetworkAdd)) Then
         If DoReadUpdateVar(CShort(m_NetworkAdd)) = False Then If HandleCommError() = False Then Exit Do
       Else
+        ' A failed identification clears the address's row too, as a failed read does.
+        m_ModBusWorker.UserInterfaceUpdate(SelectMsg.CommFail, CShort(m_NetworkAdd))
         If HandleCommError() = False Then Exit Do
       End If
       '

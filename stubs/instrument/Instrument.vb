@@ -5,9 +5,11 @@
 '   aux:    the aux-port ASCII protocol: READ lists the stored setup lines, WRITE clears them and answers
 '           with its sign, each command line is stored and answered OK (or NO when it starts with a
 '           rejected prefix), END closes the write.
-' Usage: Instrument.exe modbus|aux PORT [--units 1,2] [--set ADDR=VALUE]... [--reject PREFIX] [--seed FILE]
-'   --set writes a register in every unit (addresses and values decimal or 0x hex), e.g. --set 0x000B=0x1A
-'   for the model code; --seed gives the aux store its first lines (a MemoryWriteAux.mem dump will do).
+' Usage: Instrument.exe modbus|aux PORT [--units 1,2] [--set [UNIT:]ADDR=VALUE]... [--stop-after UNIT=FRAMES]
+'                       [--reject PREFIX] [--seed FILE]
+'   --set writes a register in every unit, or in UNIT alone (addresses and values decimal or 0x hex), e.g.
+'   --set 0x000B=0x1A for the model code; --stop-after lets UNIT answer FRAMES frames, then stay silent;
+'   --seed gives the aux store its first lines (a MemoryWriteAux.mem dump will do).
 Imports System.Collections.Concurrent
 Imports System.IO
 Imports System.Text
@@ -19,22 +21,27 @@ Module Instrument
     Private ReadOnly m_Units As New Dictionary(Of Byte, UShort())
     Private ReadOnly m_Store As New List(Of String)
     Private m_RejectPrefix As String = Nothing
+    Private ReadOnly m_AnswersLeft As New Dictionary(Of Byte, Integer)
 
     Function Main(ByVal args As String()) As Integer
         If args.Length < 2 OrElse (args(0) <> "modbus" AndAlso args(0) <> "aux") Then
-            Console.Error.WriteLine("usage: Instrument.exe modbus|aux PORT [--units 1,2] [--set ADDR=VALUE]... [--reject PREFIX] [--seed FILE]")
+            Console.Error.WriteLine("usage: Instrument.exe modbus|aux PORT [--units 1,2] [--set [UNIT:]ADDR=VALUE]... [--stop-after UNIT=FRAMES] [--reject PREFIX] [--seed FILE]")
             Return 2
         End If
         Dim unitIds As New List(Of Byte) From {1}
-        Dim presets As New List(Of KeyValuePair(Of Integer, Integer))
+        Dim presets As New List(Of Tuple(Of Integer, Integer, Integer))
         Dim i As Integer = 2
         While i < args.Length - 1
             Select Case args(i)
                 Case "--units"
                     unitIds = args(i + 1).Split(","c).Select(Function(u) CByte(u)).ToList()
                 Case "--set"
+                    Dim unitAndPair As String() = args(i + 1).Split(":"c)
+                    Dim pair As String() = unitAndPair.Last().Split("="c)
+                    presets.Add(Tuple.Create(If(unitAndPair.Length > 1, CInt(unitAndPair(0)), -1), ParseNumber(pair(0)), ParseNumber(pair(1))))
+                Case "--stop-after"
                     Dim pair As String() = args(i + 1).Split("="c)
-                    presets.Add(New KeyValuePair(Of Integer, Integer)(ParseNumber(pair(0)), ParseNumber(pair(1))))
+                    m_AnswersLeft(CByte(pair(0))) = CInt(pair(1))
                 Case "--reject"
                     m_RejectPrefix = args(i + 1)
                 Case "--seed"
@@ -44,8 +51,8 @@ Module Instrument
         End While
         For Each unit As Byte In unitIds
             Dim table(65535) As UShort
-            For Each preset In presets
-                table(preset.Key) = CUShort(preset.Value And &HFFFF)
+            For Each preset In presets.Where(Function(p) p.Item1 < 0 OrElse p.Item1 = unit)
+                table(preset.Item2) = CUShort(preset.Item3 And &HFFFF)
             Next
             m_Units(unit) = table
         Next
@@ -115,6 +122,10 @@ Module Instrument
         If frame(frame.Count - 2) <> (crc And &HFF) OrElse frame(frame.Count - 1) <> (crc >> 8) Then Return
         Dim table As UShort() = Nothing
         If Not m_Units.TryGetValue(frame(0), table) Then Return
+        If m_AnswersLeft.ContainsKey(frame(0)) Then
+            If m_AnswersLeft(frame(0)) = 0 Then Return
+            m_AnswersLeft(frame(0)) -= 1
+        End If
         Dim address As Integer = (CInt(frame(2)) << 8) Or frame(3)
         Dim word As Integer = (CInt(frame(4)) << 8) Or frame(5)
         Dim reply As New List(Of Byte) From {frame(0), frame(1)}

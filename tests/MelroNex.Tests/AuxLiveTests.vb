@@ -46,11 +46,11 @@ Public Class AuxLiveTests
     End Sub
 
     ''' <summary>Shows the live data window for a few read cycles and returns what it showed.</summary>
-    Private Shared Function ViewLiveData(ByVal cc As CCommConfig, ByVal nam As CNetworkAddMsgSetup, ByVal read As Func(Of FViewInstrData, String)) As String
+    Private Shared Function ViewLiveData(ByVal cc As CCommConfig, ByVal nam As CNetworkAddMsgSetup, ByVal read As Func(Of FViewInstrData, String), Optional ByVal milliseconds As Integer = 6000) As String
         Dim shown As String = Nothing
         Using view As New FViewInstrData
             view.Create(cc, nam)
-            Dim timer As New Timer With {.Interval = 6000}
+            Dim timer As New Timer With {.Interval = milliseconds}
             AddHandler timer.Tick, Sub()
                                        timer.Stop()
                                        shown = read(view)
@@ -74,13 +74,17 @@ Public Class AuxLiveTests
     End Sub
 
     <Fact>
-    Public Sub LiveDataOfAGroupShowsEveryAddress()
+    Public Sub LiveDataOfAGroupShowsEachModelsOwnValuesAndClearsAnInstrumentThatStopsAnswering()
         Dim cc As New CCommConfig With {.InterfaceType = 2, .ComPort = 11, .BaudRate = 9600}
-        Dim nam As New CNetworkAddMsgSetup With {.ModeConfig = 1, .OperationMode = 1, .StartNetworkAddGroup = 4, .TotalInstrGroupNetwork = 2}
-        Using New InstrumentStandIn("modbus", "COM12", "--units", "4,5", "--set", "0x000B=0x1A", "--set", "0xE008=5", "--set", "0x3001=77")
-            Dim shown As String = ViewLiveData(cc, nam, Function(v) String.Join(";", v.dgElettricData.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Take(2).Select(Function(c) CStr(c.FormattedValue))))))
-            Assert.Contains("77", shown.Split(";"c)(0))
-            Assert.Contains("77", shown.Split(";"c)(1))
+        Dim nam As New CNetworkAddMsgSetup With {.ModeConfig = 1, .OperationMode = 1, .StartNetworkAddGroup = 4, .TotalInstrGroupNetwork = 3}
+        ' 4 is an LSX, 5 a TF1 read before it on every cycle, 6 an LSX that stops after its first cycle (6 frames).
+        Using New InstrumentStandIn("modbus", "COM12", "--units", "4,5,6", "--set", "0x000B=0x1A", "--set", "0xE008=3", "--set", "4:0x3001=1234", "--set", "4:0x3005=0x0005",
+                                    "--set", "5:0x000B=0x36", "--set", "5:0x1000=4321", "--set", "5:0x100D=0x000A", "--set", "6:0x3001=777", "--stop-after", "6=6")
+            Dim rows As Func(Of FViewInstrData, String) = Function(v) String.Join(";", v.dgElettricData.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.FormattedValue)))))
+            Dim shown As String() = ViewLiveData(cc, nam, rows, 15000).Split(";"c)
+            Assert.Equal("1.234,NoView,ON,OFF,ON,OFF", shown(0))
+            Assert.Equal("4321,NoView,OFF,ON,OFF,ON", shown(1))
+            Assert.Equal("----,----,----,----,----,----", shown(2))
         End Using
     End Sub
 End Class

@@ -143,4 +143,17 @@ Public Class WizardTests
         options.LoadData("")
         Assert.True(options.PrintPageNumber)
     End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheProgramsNameVersionAndOkTallEnoughForMonoToDraw()
+        Using about As New FAboutBox
+            about.Show()
+            ' Mono draws no text in this label below 26 px nor in this button below 22 px.
+            Assert.False(String.IsNullOrEmpty(about.Label1.Text))
+            Assert.InRange(about.Label1.Height, 26, 100)
+            Assert.Contains(GetType(FAboutBox).Assembly.GetName().Version.ToString, about.Label3.Text)
+            Assert.Equal(CWelneRelGlobal.ResourcesString("tfOKButton"), about.cmdOK.Text)
+            Assert.InRange(about.cmdOK.Height, 22, 100)
+        End Using
+    End Sub
 End Class
