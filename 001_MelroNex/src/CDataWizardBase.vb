@@ -79,12 +79,13 @@ Public Class CDataWizardBase
   End Function
 
   ''' <summary>
-  ''' A stored value shown with the decimal point index dp, as the page's boxes show it.
+  ''' A stored value shown with the decimal point index dp, as the page's 4- or 6-digit boxes show
+  ''' it, with the scale's prefix (e.g. "2.00 m").
   ''' </summary>
-  Protected Shared Function PrintScaled(value As Integer, dp As Integer) As String
-    Dim fts As New CFloatToIntDPScale(4)
+  Protected Shared Function PrintScaled(value As Integer, dp As Integer, Optional digit4or6 As Integer = 4) As String
+    Dim fts As New CFloatToIntDPScale(digit4or6)
     fts.IntDPScale(value, dp)
-    Return fts.ToString
+    Return fts.Text.Trim
   End Function
 
   Public Overridable Function IsEqual(obj As CDataWizardBase) As Boolean

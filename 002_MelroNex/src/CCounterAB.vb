@@ -462,12 +462,22 @@ Public Class CCounterAB
 #Region "Stampa"
     Public Overrides Function GetTableToPrint() As System.Collections.Generic.List(Of String)
         Dim TableToPrint As List(Of String) = MyBase.GetTableToPrint
+        Dim Scale6 As New CScale4or6Digit(6)
+        Dim CounterA As String = CWelneRelGlobal.ResourcesString("FWCounterAB.frmCounterAPulseWeight.Text") & " - "
+        Dim CounterB As String = CWelneRelGlobal.ResourcesString("FWCounterAB.frmCounterBPulseWeight.Text") & " - "
         TableToPrint.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWCounterAB.lblTitle.Text")))
+        ' The rows FWCounterAB shows, in its 6-digit boxes: the electric scale only where
+        ' VerificaFunzione shows it, then each counter's maximum displayed value and pulse weight.
+        If m_RangeTF12.TFxFunction > EnumVarie.eTF16Func.TFCountAModAceleration Then
+            TableToPrint.AddRange(New String() { _
+                CWelneRelGlobal.ResourcesString("FWCounterAB.Label5.Text"), PrintScaled(MinElectricScale, ElectricDigitalPoint, 6),
+                CWelneRelGlobal.ResourcesString("FWCounterAB.Label4.Text"), PrintScaled(MaxElectricScale, ElectricDigitalPoint, 6)})
+        End If
         TableToPrint.AddRange(New String() { _
-            CWelneRelGlobal.ResourcesString("FWCounterAB.Label5.Text"), PrintScaled(MinElectricScale, ElectricDigitalPoint),
-            CWelneRelGlobal.ResourcesString("FWCounterAB.Label4.Text"), PrintScaled(MaxElectricScale, ElectricDigitalPoint),
-            CWelneRelGlobal.ResourcesString("FWCounterAB.frmCounterAPulseWeight.Text") & " - " & CWelneRelGlobal.ResourcesString("FWCounterAB.Label1.Text"), PrintScaled(CounterAPulseWeight, CounterADigitalPoint),
-            CWelneRelGlobal.ResourcesString("FWCounterAB.frmCounterBPulseWeight.Text") & " - " & CWelneRelGlobal.ResourcesString("FWCounterAB.Label3.Text"), PrintScaled(CounterBPulseWeight, CounterBDigitalPoint)})
+            CounterA & CWelneRelGlobal.ResourcesString("FWCounterAB.Label2.Text"), Scale6(MeasureDigitalPointCounterA).Testo,
+            CounterA & CWelneRelGlobal.ResourcesString("FWCounterAB.Label1.Text"), PrintScaled(CounterAPulseWeight, CounterADigitalPoint, 6),
+            CounterB & CWelneRelGlobal.ResourcesString("FWCounterAB.Label6.Text"), Scale6(MeasureDigitalPointCounterB).Testo,
+            CounterB & CWelneRelGlobal.ResourcesString("FWCounterAB.Label3.Text"), PrintScaled(CounterBPulseWeight, CounterBDigitalPoint, 6)})
         Return TableToPrint
     End Function
 #End Region

@@ -293,8 +293,10 @@ Public Class CFiltroDigitale
     Public Overrides Function GetTableToPrint() As System.Collections.Generic.List(Of String)
         GetTableToPrint = MyBase.GetTableToPrint()
         GetTableToPrint.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWFiltroDigitale.lblTitle.Text")))
+        ' Campo as FWFiltroDigitale shows it, with the decimal point its limits give.
+        SetLimitiCampo()
         GetTableToPrint.AddRange(New String() { _
-            CWelneRelGlobal.ResourcesString("FWFiltroDigitale.Label4.Text"), Campo.ToString,
+            CWelneRelGlobal.ResourcesString("FWFiltroDigitale.Label4.Text"), PrintScaled(Campo, Scale.DPCampoFiltroDigitale),
             CWelneRelGlobal.ResourcesString("FWFiltroDigitale.Label5.Text"), Coeff.ToString})
     End Function
 End Class

@@ -155,7 +155,9 @@ Partial Class FPrintPrototype
         'FPrintPrototype
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        ' Mono: its default font measures larger, so scaling by font would widen the table past the
+        ' paper; the prototype keeps its designed size (hundredths of an inch on the page).
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(755, 229)
         Me.Controls.Add(Me.lblNomeParametro)
         Me.Controls.Add(Me.lblValoreParametro)

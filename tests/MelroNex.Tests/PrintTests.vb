@@ -41,5 +41,35 @@ Public Class PrintTests
         options.PrintNotePiePagina = False
         options.SaveData("")
         Assert.DoesNotContain("Footnote two", PrintedText(Sub() Call New CGestioneProgrammi().PrintProgramma(id)))
+
+        ' A TF1 on a UDM60, function 8: counter values and the filter band as their pages' boxes show them.
+        Dim tfId As Integer = TestProgram.CreateNewIDProgramma()
+        Dim g As New CGestioneProgrammi
+        g.ModInstr.NomeProgramma = "TF1 " & tfId
+        g.ModInstr.ModelloStrumento = 3
+        g.ModInstr.SlotA = 4
+        CType(g.CollCDataWizard("CRangeTF12"), CRangeTF12).TFxFunction = 8
+        With CType(g.CollCDataWizard("CCounterAB"), CCounterAB)
+            .MeasureDigitalPointCounterA = 2
+            .CounterAPulseWeight = 25000
+            .CounterADigitalPoint = 0
+            .CounterBPulseWeight = 1
+            .CounterBDigitalPoint = 0
+        End With
+        CType(g.CollCDataWizard("CFiltroDigitale"), CFiltroDigitale).Campo = 25
+        g.SaveDataToDBInstr(tfId, True)
+        printed = PrintedText(Sub() Call New CGestioneProgrammi().PrintProgramma(tfId))
+        Assert.Contains("111.111", printed)
+        Assert.Contains("0.25000", printed)
+        Assert.Contains("0.00001", printed)
+        Assert.Matches("Filter band\s+2\.5\s", printed)
+    End Sub
+
+    <Fact>
+    Public Sub PrintedTablesFitInsideThePaperMargins()
+        Dim header As New CCellStyle
+        Call New FPrintPrototype().CreateHeaderDoc(header, New List(Of CCellStyle))
+        ' Within the paper, less CPrintTable's half-inch margins.
+        Assert.InRange(header.Size.Width, 1, New Drawing.Printing.PrintDocument().DefaultPageSettings.PaperSize.Width - 100)
     End Sub
 End Class
