@@ -317,20 +317,29 @@ Implements ICloneable
                 rect.Size -= New Size(.FrameSize, .FrameSize)
             End If
 
-            ' Mono drops text on a printer page when it is laid out in a rectangle, places it in
-            ' points while the page unit is 1/100 inch and ignores line breaks. So each line is
-            ' aligned in the rectangle here and drawn from its top-left point.
+            ' Mono drops text on a printer page when it is laid out in a rectangle, places and
+            ' measures it in points while the page unit is 1/100 inch, and ignores line breaks. So
+            ' each line is wrapped at the rectangle's width, aligned in it here and drawn from its
+            ' top-left point, measures taken back to page units.
             Dim font As New Font(.FontName, CSng(.FontSize), .FontStyle)
-            Dim lines As String() = .Text.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
-            Dim lineHeight As Single = g.MeasureString("X", font).Height
-            Dim top As Single = rect.Top
-            If .TextFormat.LineAlignment = StringAlignment.Center Then top += (rect.Height - lineHeight * lines.Length) / 2
-            If .TextFormat.LineAlignment = StringAlignment.Far Then top += rect.Height - lineHeight * lines.Length
             Dim toPoints As Single = 1
             If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso g.PageUnit = GraphicsUnit.Display AndAlso g.DpiX > 100 Then toPoints = 0.72F
+            Dim widthOf As Func(Of String, Single) = Function(t) g.MeasureString(t, font).Width / toPoints
+            Dim lines As New List(Of String)
+            For Each textLine As String In .Text.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
+                Dim wrapped As String = ""
+                For Each word As String In textLine.Split(" "c)
+                    If wrapped <> "" AndAlso widthOf(wrapped & " " & word) > rect.Width Then lines.Add(wrapped) : wrapped = word Else wrapped = If(wrapped = "", word, wrapped & " " & word)
+                Next
+                lines.Add(wrapped)
+            Next
+            Dim lineHeight As Single = g.MeasureString("X", font).Height / toPoints
+            Dim top As Single = rect.Top
+            If .TextFormat.LineAlignment = StringAlignment.Center Then top += (rect.Height - lineHeight * lines.Count) / 2
+            If .TextFormat.LineAlignment = StringAlignment.Far Then top += rect.Height - lineHeight * lines.Count
             For Each line As String In lines
                 Dim left As Single = rect.Left
-                Dim lineWidth As Single = g.MeasureString(line, font).Width
+                Dim lineWidth As Single = widthOf(line)
                 If .TextFormat.Alignment = StringAlignment.Center Then left += (rect.Width - lineWidth) / 2
                 If .TextFormat.Alignment = StringAlignment.Far Then left += rect.Width - lineWidth
                 g.DrawString(line, font, New SolidBrush(.FontColor), left * toPoints, top * toPoints)
