@@ -63,6 +63,9 @@ Public Class PrintTests
         Assert.Contains("0.25000", printed)
         Assert.Contains("0.00001", printed)
         Assert.Matches("Filter band\s+2\.5\s", printed)
+        ' Function 8's counters page has no electric scale.
+        Dim counters As Integer = printed.IndexOf(CWelneRelGlobal.ResourcesString("FWCounterAB.lblTitle.Text"))
+        Assert.DoesNotContain("electrical", printed.Substring(counters, printed.IndexOf("0.00001") - counters))
     End Sub
 
     <Fact>
