@@ -723,13 +723,23 @@ Public Class CAlarm
     ' Restituisce l'oggetto che implementa una coppia di valori da stampare
     Public Overrides Function GetTableToPrint() As List(Of String)
         Dim ListaValori As List(Of String) = MyBase.GetTableToPrint
+        ' The display scale and digit count that FWAlarm's boxes use (ImpostaScalaMisura); its set
+        ' point box keeps 4 digits.
+        Dim limitiScala As CScaleMisuraDisplay = Me.Scale
+        Dim digit4or6 As Integer = If(m_ModInstr.InstrBaseInfo.IsUDM60, 6, 4)
+        If m_ModInstr.InstrBaseInfo.IsUDM60 Then
+            If m_Channel <> 0 Then limitiScala = Me.ScaleB
+        ElseIf (m_ModInstr.InstrBaseInfo.IsTF1 Or m_ModInstr.InstrBaseInfo.IsTF2) And _
+               m_RangeTF12.TFxFunction <> EnumVarie.eTFx_Function.ThermoCouple And m_RangeTF12.TFxFunction <> EnumVarie.eTFx_Function.SingleDifferential Then
+            limitiScala = Me.ScaleB
+        End If
         ListaValori.AddRange(PrintTableTitle(String.Format(CWelneRelGlobal.ResourcesString("tmCaptionAlarm"), ClassName.Substring(ClassName.Length - 1))))
         ListaValori.AddRange(New String() { _
             CWelneRelGlobal.ResourcesString("FWAlarm.frmChannel.Text"), PrintListItem("optChannel", 2, Channel),
-            CWelneRelGlobal.ResourcesString("FWAlarm.Label1.Text"), MinAlarmScale.ToString,
-            CWelneRelGlobal.ResourcesString("FWAlarm.Label2.Text"), MaxAlarmScale.ToString,
-            CWelneRelGlobal.ResourcesString("FWAlarm.Label3.Text"), AlarmSetPoint.ToString,
-            CWelneRelGlobal.ResourcesString("FWAlarm.Label4.Text"), Isteresi.ToString,
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label1.Text"), PrintScaled(MinAlarmScale, limitiScala.DigitalPointScalaDisplay, digit4or6),
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label2.Text"), PrintScaled(MaxAlarmScale, limitiScala.DigitalPointScalaDisplay, digit4or6),
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label3.Text"), PrintScaled(AlarmSetPoint, limitiScala.DigitalPointScalaDisplay),
+            CWelneRelGlobal.ResourcesString("FWAlarm.Label4.Text"), PrintScaled(Isteresi, limitiScala.DigitalPointScalaDisplay, digit4or6),
             CWelneRelGlobal.ResourcesString("FWAlarm.Label5.Text"), RitAttivazione.ToString,
             CWelneRelGlobal.ResourcesString("FWAlarm.Label6.Text"), RitDisattivazione.ToString,
             CWelneRelGlobal.ResourcesString("FWAlarm.Label7.Text"), PrintListItem("optAlarmType", 6, AlarmType),

@@ -389,9 +389,12 @@ Public Class CLinearize
         Dim tmpList = MyBase.GetTableToPrint()
         tmpList.AddRange(PrintTableTitle(String.Format(CWelneRelGlobal.ResourcesString("tmCaptionLinearize"), If(ClassName = "CLinearize", "", CWelneRelGlobal.ResourcesString("tmCanaleF")))))
         tmpList.AddRange(New String() {CWelneRelGlobal.ResourcesString("FWLinearize.Label5.Text"), NumSpezzate.ToString})
+        ' As FWLinearize's boxes show them: inputs on the electric scale, outputs on the display scale.
+        Dim scala As CScaleMisuraDisplay = If(ModInstr.InstrBaseInfo.IsUDM60 AndAlso ClassName = "CLinearizeB", ScaleB, Scale)
+        Dim digit4or6 As Integer = If(ModInstr.InstrBaseInfo.IsUDM60, 6, 4)
         For i As Integer = 0 To NumSpezzate - 1
-            tmpList.AddRange(New String() {String.Format("{0} {1}", CWelneRelGlobal.ResourcesString("FWLinearize.Label1.Text"), i + 1), CoordinateIn(i).ToString, _
-                                           String.Format("{0} {1}", CWelneRelGlobal.ResourcesString("FWLinearize.Label2.Text"), i + 1), CoordinateOut(i).ToString})
+            tmpList.AddRange(New String() {String.Format("{0} {1}", CWelneRelGlobal.ResourcesString("FWLinearize.Label1.Text"), i + 1), PrintScaled(CoordinateIn(i), scala.DigitalPointScalaElettricaImpostata, digit4or6), _
+                                           String.Format("{0} {1}", CWelneRelGlobal.ResourcesString("FWLinearize.Label2.Text"), i + 1), PrintScaled(CoordinateOut(i), scala.DigitalPointScalaDisplay, digit4or6)})
         Next
 
         Return tmpList

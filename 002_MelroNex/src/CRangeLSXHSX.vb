@@ -300,7 +300,7 @@ Public Class CRangeLSXHSX
         TableToPrint.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.lblTitle.Text")))
         TableToPrint.AddRange(New String() { _
             CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmMeasureType.Text"), PrintListItem("optMeasureType", 2, MeasureType),
-            CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmIntegrationTime.Text"), PrintListItem("optIntegrationTime", 2, IntegrationTime),
+            CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmIntegrationTime.Text"), PrintListItem("optIntegrationTime", 2, IntegrationTime) & If(IntegrationTime = 1, " " & PrintScaled(IntTime, 4) & " mSec.", ""),
             If(ModInstr.InstrBaseInfo.IsHSX, CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmRangeHSX.Text"), CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmRangeLSXLSE.Text")), PrintListItem(If(ModInstr.InstrBaseInfo.IsHSX, "optRangeHSX", "optRangeLSXLSE"), 6, Range),
             CWelneRelGlobal.ResourcesString("FWRangeLSXHSX.frmDigitalInFunction.Text"), PrintListItem("optDigitalInFunction", 3, DigitalInFunction)})
 

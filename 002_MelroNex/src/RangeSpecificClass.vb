@@ -615,7 +615,7 @@ Public Class CRangeTRX
         table.AddRange(PrintTableTitle(CWelneRelGlobal.ResourcesString("FWRangeTRX.lblTitle.Text")))
         table.AddRange(New String() { _
             CWelneRelGlobal.ResourcesString("FWRangeTRX.frmProbeSelect.Text"), PrintListItem("optProbeSelect", 3, ProbeSelect),
-            CWelneRelGlobal.ResourcesString("FWRangeTRX.frmCJC.Text"), PrintListItem("optCJC", 2, CJC),
+            CWelneRelGlobal.ResourcesString("FWRangeTRX.frmCJC.Text"), PrintListItem("optCJC", 2, CJC) & If(CJC = 1, " " & PrintScaled(TempCJC, 5) & " °C", ""),
             CWelneRelGlobal.ResourcesString(New String() {"FWRangeTRX.frmRangeTC.Text", "FWRangeTRX.frmRangeRTD.Text", "FWRangeTRX.frmRangeRES.Text"}(ProbeSelect)), PrintListItem(New String() {"optRangeTC", "optRangeRTD", "optRangeRES"}(ProbeSelect), 6, Range),
             CWelneRelGlobal.ResourcesString("FWRangeTRX.frmDigitalInFunction.Text"), PrintListItem("optDigitalInFunction", 3, DigitalInFunction)})
 

@@ -66,6 +66,32 @@ Public Class PrintTests
         ' Function 8's counters page has no electric scale.
         Dim counters As Integer = printed.IndexOf(CWelneRelGlobal.ResourcesString("FWCounterAB.lblTitle.Text"))
         Assert.DoesNotContain("electrical", printed.Substring(counters, printed.IndexOf("0.00001") - counters))
+
+        ' Display scale 0.0 - 150.0: alarm values and linearization points keep their decimal point;
+        ' a manual integration time is printed with its choice.
+        Dim decimalsId As Integer = TransferTests.SaveLsxProgram()
+        g = New CGestioneProgrammi
+        g.LoadDataFromDBInstr(decimalsId)
+        With CType(g.CollCDataWizard("CRangeLSXHSX"), CRangeLSXHSX)
+            .IntegrationTime = 1
+            .IntTime = 2375
+        End With
+        With CType(g.CollCDataWizard("CInOutScale"), CInOutScale)
+            .ElectricDigitalPoint = 3
+            .MeasureDigitalPoint = 4
+            .Linearizzazione = 1
+        End With
+        With CType(g.CollCDataWizard("CLinearize"), CLinearize)
+            .NumSpezzate = 2
+            .CoordinateIn(1) = 1250
+            .CoordinateOut(1) = 805
+        End With
+        g.SaveDataToDBInstr(decimalsId, False)
+        printed = PrintedText(Sub() Call New CGestioneProgrammi().PrintProgramma(decimalsId))
+        Assert.Matches("Alarm set point\s+75\.0\s", printed)
+        Assert.Contains("12.50", printed)
+        Assert.Contains("80.5", printed)
+        Assert.Contains("Manual 237.5 mSec.", printed)
     End Sub
 
     <Fact>
