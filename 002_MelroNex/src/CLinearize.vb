@@ -383,13 +383,13 @@ Public Class CLinearize
     End Sub
 
     ''' <summary>
-    ''' Adds no lines of its own. The print table is exactly the base class list.
+    ''' The segment count, then each point as FWLinearize's boxes show it: the input on the electric
+    ''' scale, the output on the display scale.
     ''' </summary>
     Public Overrides Function GetTableToPrint() As System.Collections.Generic.List(Of String)
         Dim tmpList = MyBase.GetTableToPrint()
         tmpList.AddRange(PrintTableTitle(String.Format(CWelneRelGlobal.ResourcesString("tmCaptionLinearize"), If(ClassName = "CLinearize", "", CWelneRelGlobal.ResourcesString("tmCanaleF")))))
         tmpList.AddRange(New String() {CWelneRelGlobal.ResourcesString("FWLinearize.Label5.Text"), NumSpezzate.ToString})
-        ' As FWLinearize's boxes show them: inputs on the electric scale, outputs on the display scale.
         Dim scala As CScaleMisuraDisplay = If(ModInstr.InstrBaseInfo.IsUDM60 AndAlso ClassName = "CLinearizeB", ScaleB, Scale)
         Dim digit4or6 As Integer = If(ModInstr.InstrBaseInfo.IsUDM60, 6, 4)
         For i As Integer = 0 To NumSpezzate - 1
