@@ -553,7 +553,9 @@ Public Class FensaVik4or6DigitBox
 
             ' Se la selezione viene estesa oltre allora ricalcola la lunghezza che deve terminare subito prima della visualizzazione dell'unità di misura.
             If (m_tb.SelectionStart + m_tb.SelectionLength) > position Then
-                m_tb.SelectionLength = position - m_tb.SelectionStart
+                ' Select sets the start again: Mono keeps the anchor of a selection made backwards
+                ' after the unit, and a new length alone would then select the unit.
+                m_tb.Select(m_tb.SelectionStart, position - m_tb.SelectionStart)
             End If
 
         Else
