@@ -15,12 +15,7 @@ Public Class AuxLiveTests
             Assert.Equal(DialogResult.OK, TransferTests.RunDialog(New FAuxProgParameter(EnumVarie.eAction.WriteConfig, id, cc, 0)))
             Assert.Equal(DialogResult.OK, TransferTests.RunDialog(New FAuxProgParameter(EnumVarie.eAction.ReadConfig, 2, cc, sent.ModInstr.CodificaModuliCustom)))
         End Using
-        Dim read As New CGestioneProgrammi
-        read.LoadDataFromDBInstr(2)
-        Assert.Equal(2000, CType(read.CollCDataWizard("CInOutScale"), CInOutScale).MaxElectricScale)
-        Assert.Equal(1500, CType(read.CollCDataWizard("CInOutScale"), CInOutScale).MaxMeasureScale)
-        Assert.Equal(750, CType(read.CollCDataWizard("CAlarm1"), CAlarm).AlarmSetPoint)
-        Assert.Equal(2S, CType(read.CollCDataWizard("CDisplay"), CDisplay).DisplayColor)
+        TransferTests.AssertReservedRecordHoldsTheSavedLsxProgram()
     End Sub
 
     <Fact>

@@ -22,6 +22,16 @@ Public Class TransferTests
         Return id
     End Function
 
+    ''' <summary>The reserved record 2, read back from the instrument, holds SaveLsxProgram's values.</summary>
+    Friend Shared Sub AssertReservedRecordHoldsTheSavedLsxProgram()
+        Dim read As New CGestioneProgrammi
+        read.LoadDataFromDBInstr(2)
+        Assert.Equal(2000, CType(read.CollCDataWizard("CInOutScale"), CInOutScale).MaxElectricScale)
+        Assert.Equal(1500, CType(read.CollCDataWizard("CInOutScale"), CInOutScale).MaxMeasureScale)
+        Assert.Equal(750, CType(read.CollCDataWizard("CAlarm1"), CAlarm).AlarmSetPoint)
+        Assert.Equal(2S, CType(read.CollCDataWizard("CDisplay"), CDisplay).DisplayColor)
+    End Sub
+
     Friend Shared Function RunDialog(ByVal dialog As Form) As DialogResult
         Using dialog
             dialog.ShowDialog()
@@ -68,12 +78,7 @@ Public Class TransferTests
             Assert.Equal(1, nam.SelNetworkAdd)
             Assert.Equal(DialogResult.OK, RunDialog(New FProgParameter(EnumVarie.eAction.ReadConfig, 2, cc, nam)))
         End Using
-        Dim read As New CGestioneProgrammi
-        read.LoadDataFromDBInstr(2)
-        Assert.Equal(2000, CType(read.CollCDataWizard("CInOutScale"), CInOutScale).MaxElectricScale)
-        Assert.Equal(1500, CType(read.CollCDataWizard("CInOutScale"), CInOutScale).MaxMeasureScale)
-        Assert.Equal(750, CType(read.CollCDataWizard("CAlarm1"), CAlarm).AlarmSetPoint)
-        Assert.Equal(2S, CType(read.CollCDataWizard("CDisplay"), CDisplay).DisplayColor)
+        AssertReservedRecordHoldsTheSavedLsxProgram()
     End Sub
 
     <Fact>
