@@ -7,6 +7,7 @@ Partial Public Class CCommCode
 #Region "Variabili gestione della comunicazione seriale"
     'variabili per la gestione degli eventi
     Public Event CommStatus As EventHandler
+    Private m_ptrCommEvtMask As IntPtr
 #End Region
 
 #Region "Costruttore"
@@ -21,6 +22,7 @@ Partial Public Class CCommCode
         m_ptrOverlappedWrite = Marshal.AllocHGlobal(Marshal.SizeOf(m_OverlappedWrite))
         m_ptrOverlappedCommEvent = Marshal.AllocHGlobal(Marshal.SizeOf(m_OverlappedCommEvent))
         m_ptrOverlappedRead = Marshal.AllocHGlobal(Marshal.SizeOf(m_OverlappedRead))
+        m_ptrCommEvtMask = Marshal.AllocHGlobal(Marshal.SizeOf(GetType(Integer)))
 
     End Sub
 #End Region
@@ -254,6 +256,7 @@ Partial Public Class CCommCode
             Marshal.FreeHGlobal(Me.m_ptrOverlappedWrite)
             Marshal.FreeHGlobal(Me.m_ptrOverlappedCommEvent)
             Marshal.FreeHGlobal(Me.m_ptrOverlappedRead)
+            Marshal.FreeHGlobal(Me.m_ptrCommEvtMask)
         End If
         ' The pointers are never reallocated, so a disposed instance cannot be opened again.
         ' Further Dispose calls do nothing.
@@ -355,6 +358,7 @@ Partial Public Class CCommCode
             'controlla se la porta  essere aperta
             If GetFileType(hNewCommFile) <> FILE_TYPE_CHAR Then
                 ' Rejects handles that are not character devices, such as disk files.
+                CloseHandle(hNewCommFile)
                 RaiseEvent CommStatus(Me, New CCommStatusEventArgs(eCommStatus.csCommCreateThreadsError))
 
                 Return False
@@ -363,6 +367,7 @@ Partial Public Class CCommCode
             'controlla lo stato del gestore seriale
             If Me.m_hCommFile <> -1 Then
                 ' A second open while a handle is stored is refused; Close must come first.
+                CloseHandle(hNewCommFile)
                 RaiseEvent CommStatus(Me, New CCommStatusEventArgs(eCommStatus.csCommCreateThreadsError))
 
                 Return False
@@ -428,6 +433,8 @@ Partial Public Class CCommCode
             If Not Me.m_SignalReadWriteThreadReady(READ_THREAD).WaitOne(500, False) Then
                 'termina tutti gli elementi
                 If Me.m_ReadThread.IsAlive Then Me.m_ReadThread.Abort()
+                Me.m_CloseThread.Set()
+                If Not Me.m_WriteThread.Join(500) Then Me.m_WriteThread.Abort()
                 CloseHandle(Me.m_hCommFile)
                 Me.m_hCommFile = -1
 
@@ -557,8 +564,8 @@ Partial Public Class CCommCode
     'SplitWriteCommFrame(): in caso di interfaccia hardware lente o in caso ci siano perturbazioni di rete
     Public Function SplitWriteCommFrame(ByVal nBlockSize As Integer, ByVal nTimeIntraBlockTx As Integer) As Boolean
 
-        'return su porta aperta
-        If Me.m_hCommFile <> -1 Then Return False
+        'return su porta chiusa
+        If Me.m_hCommFile = -1 Then Return False
 
         'parametri non validi
         If nBlockSize < 0 Or nTimeIntraBlockTx < 0 Then Return False
@@ -568,6 +575,7 @@ Partial Public Class CCommCode
         ' A block size of 0 sends the frame in one WriteFile; the time is in ms. StartComm resets
         ' both to 0 on every open.
         Me.m_WaitTimeIntraBlockWrite = nTimeIntraBlockTx
+        Return True
     End Function
 
 #Region "Funzioni private per la gestione della comunicazione"
@@ -621,12 +629,12 @@ Partial Public Class CCommCode
 
         'initialize output code and flag
         Dim dwErrorCode As Integer
-        ' Returns True only when WaitCommEvent is left pending. Returns False when a close was
-        ' requested or the wait did not start. An immediate completion throws.
+        ' Returns True when WaitCommEvent is left pending or has already completed. Returns False
+        ' when a close was requested or the wait did not start.
         Dim bPendingFlag As Boolean = False
 
-        'allocate an event mask variable
-        Dim ptrEvMask As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(dwEvtMask))
+        'event mask variable kept until Dispose
+        Dim ptrEvMask As IntPtr = Me.m_ptrCommEvtMask
         'initialize event mask
         Marshal.WriteInt32(ptrEvMask, 0)
 
@@ -634,7 +642,7 @@ Partial Public Class CCommCode
         If Me.m_CloseThread.WaitOne(0, False) = False Then
 
             'attende fino al verificarsi di un evento sulla porta di lettura
-            If WaitCommEvent(Me.m_hCommFile, ptrEvMask, Me.m_ptrOverlappedCommEvent) Then Throw New CCommCodeException("SetupCommEvent(): Evento errore già presente; non dovrebbe capitare!!!")
+            If WaitCommEvent(Me.m_hCommFile, ptrEvMask, Me.m_ptrOverlappedCommEvent) Then Return True
 
             'legge la mascherara dell'evento occorso
             dwEvtMask = Marshal.ReadInt32(ptrEvMask)
@@ -647,9 +655,6 @@ Partial Public Class CCommCode
                 bPendingFlag = True
             End If
         End If
-
-        'libera dalla memoria la maschera degli eventi
-        Marshal.FreeHGlobal(ptrEvMask)
 
         'restituisce il codice di ritorno
         Return bPendingFlag
@@ -681,6 +686,7 @@ Partial Public Class CCommCode
                 'segnala un errore 
                 Throw New CCommCodeException("HandleCommEvent(): Errore non previsto in GetOverlappedResult(...):" & dwErrorCode.ToString)
             End If
+            dwEvtMask = Marshal.ReadInt32(Me.m_ptrCommEvtMask)
         End If
 
         'controlla gli errori hardware della protezione USART e nel 
@@ -737,6 +743,7 @@ Partial Public Class CCommCode
             ' BufferSize when the read thread starts.
             dwNumberOfByteToRead = Me.m_wSizeRxBuffer
         End If
+        If dwNumberOfByteToRead > InputBuffer.Length Then dwNumberOfByteToRead = InputBuffer.Length
 
         'pulisce il buffer prima di iniziare l'operazione di lettura
         Array.Clear(InputBuffer, 0, dwNumberOfByteToRead)
@@ -878,8 +885,9 @@ Partial Public Class CCommCode
                 'attende la validità del'evento
                 Select Case System.Threading.WaitHandle.WaitAny(WaitToObject, INFINITE, False)
                     ' WaitAny returns the lowest signalled index, so a close request beats a
-                    ' completed write. The loop then ends with bContinue still True.
+                    ' completed write. The loop then ends with bContinue set to False.
                     Case 0 'condizione di CHIUSURA
+                        bContinue = False
                         Exit Do
                     Case 1 'evento occorso
                     Case Else
@@ -907,6 +915,7 @@ Partial Public Class CCommCode
         Loop While dwNumberOfBytesToWrite > 0
 
         'restituisce la condizione di uscita dal loop di scrittura
+        SetEventWakeupThread.Close()
         Return bContinue
     End Function
 
