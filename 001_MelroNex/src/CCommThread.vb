@@ -113,6 +113,7 @@ Public Class CCommThread
             If m_CommType = CommType.Rs232 Then Throw New ApplicationException("Operazione non valida per una comunicazione Rs232")
             ' Cleared first so a failed connect leaves no endpoint for ReOpenTcpIp to reuse.
             m_HostIPAddress = Nothing
+            If m_Socket IsNot Nothing Then m_Socket.Close()
             m_Socket = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
             m_Socket.Connect(hostEndPoint)
             If m_Socket.Connected = False Then Return False
@@ -135,6 +136,7 @@ Public Class CCommThread
 
         Try
             If m_CommType = CommType.Rs232 Then Throw New ApplicationException("Operazione non valida per una comunicazione Rs232")
+            If m_Socket IsNot Nothing Then m_Socket.Close()
             m_Socket = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
             m_Socket.Connect(m_HostIPAddress)
             If m_Socket.Connected = False Then Return False
@@ -520,6 +522,9 @@ Public Class CCommThread
                             m_ErrorHostDisconnect += 1
                             Continue Do
 
+                        Case eSerialError.seUart
+                            Exit Do
+
                         Case eSerialError.seSocketErrorNonGestito
                             Exit Do
 
@@ -635,6 +640,7 @@ Public Class CCommThread
             Return False
 
         Catch ex As Exception
+            SetSerialError(eSerialError.seUart)
             Return False
         End Try
 
@@ -708,8 +714,8 @@ Public Class CCommThread
                 ' 3000 ms timeout gives up after 1,003,000.
                 TickCount = My.Computer.Clock.TickCount + m_TimeOutRx
 
-                ' With ByteToReceive 0 the loop makes one pass, so only bytes already buffered are
-                ' read and FrameRx keeps its full 3072-byte length.
+                ' With ByteToReceive 0 the loop reads until the timeout or a full buffer, and the
+                ' reply is trimmed to the bytes read.
                 Do
 
                     Try
@@ -720,7 +726,7 @@ Public Class CCommThread
                             Throw New SocketException(10060) 'simula il time out
                         End If
                         System.Threading.Thread.Sleep(1)
-                        Do While m_Socket.Available > 0
+                        Do While m_Socket.Available > 0 AndAlso ByteRx < SizeRx
                             If m_AsyComm.CancellationPending Then Return False
                             ' Bytes are taken one at a time at offset ByteRx, so the buffer fills
                             ' in arrival order.
@@ -732,6 +738,10 @@ Public Class CCommThread
                         Select Case ex.SocketErrorCode
                             ' The partial reply is kept, trimmed, for the caller to inspect.
                             Case SocketError.TimedOut
+                                If (m_ByteToReceive = 0) AndAlso (ByteRx > 0) Then
+                                    Array.Resize(m_FrameRx, ByteRx)
+                                    Return True
+                                End If
                                 SetSerialError(eSerialError.seTimeOut)
                                 If ByteRx = 0 Then
                                     Array.Resize(m_FrameRx, 0)
@@ -748,10 +758,11 @@ Public Class CCommThread
                         End Select
                         Return False
                     Catch ex As Exception
+                        SetSerialError(eSerialError.seSocketErrorNonGestito)
                         Return False
                     End Try
 
-                Loop Until ByteRx >= m_ByteToReceive
+                Loop Until ByteRx >= SizeRx
 
         End Select
 
@@ -911,6 +922,8 @@ Public Class CCommThread
     Protected Overridable Sub Dispose(ByVal disposing As Boolean)
         If Not Me.disposedValue Then
             If disposing Then
+                If m_rs232 IsNot Nothing Then m_rs232.Dispose()
+                If m_Socket IsNot Nothing Then m_Socket.Close()
             End If
 
         End If
