@@ -44,6 +44,7 @@ Public Class CFunctionBackgroundWorker
             Application.DoEvents()
         End While
 
+        RemoveHandler m_Worker.DoWork, doWorkSub
         Return Me.Result
     End Function
 #End Region
