@@ -113,7 +113,7 @@ Public Class CINISectionEntry
                 ' Dropping the last separator avoids an empty final name. For example, buffer
                 ' "a\0b\0\0" returns 4, which is cut to 3 ("a\0b") and splits into {"a", "b"}.
                 If (Count > 0) Then Count -= 1
-                Dim t As String = Encoding.UTF8.GetString(stringBuilder, 0, Count)
+                Dim t As String = Encoding.Default.GetString(stringBuilder, 0, Count)
                 If (t = "") Then
                     Exit While
                 Else
@@ -138,7 +138,7 @@ Public Class CINISectionEntry
             Count = GetPrivateProfileString(0, "", "", stringBuilder, maxSize, Name)
             If (Count < maxSize - 2) Then
                 If (Count > 0) Then Count -= 1
-                Dim t As String = Encoding.UTF8.GetString(stringBuilder, 0, Count)
+                Dim t As String = Encoding.Default.GetString(stringBuilder, 0, Count)
                 If (t = "") Then
                     Exit While
                 Else
