@@ -73,6 +73,10 @@ Public Class CListControlItem
             Return (Me.ItemID = i.ItemID)
         End If
     End Function
+
+    Public Overrides Function GetHashCode() As Integer
+        Return m_ItemID.GetHashCode()
+    End Function
 #End Region 'Public function
 
 End Class
