@@ -23,7 +23,7 @@ Public Class CTortalorCheckBoxGroup
     Public Event ChangedValue(ByVal oldValue As Integer, ByVal newValue As Integer)
 
     Public Sub New(ByVal groupBox As GroupBox)
-        m_Value = 0   '   Cosi' all'inizio avvio una modifica (anche se il valore iniziale e' zero)
+        m_Value = -1   '   Cosi' all'inizio avvio una modifica (anche se il valore iniziale e' zero)
         Me.InitControlByTag(groupBox, 0)
     End Sub
 
@@ -41,7 +41,7 @@ Public Class CTortalorCheckBoxGroup
         If baseResStart = "" Then
             Throw New ArgumentException("Il parametro 'baseResStart' non può essere vuoto.")
         End If
-        m_Value = 0   '   Cosi' all'inizio avvio una modifica (anche se il valore iniziale e' zero)
+        m_Value = -1   '   Cosi' all'inizio avvio una modifica (anche se il valore iniziale e' zero)
         Me.InitControl(groupBox, 0, baseResStart)
     End Sub
 
@@ -206,17 +206,24 @@ Public Class CTortalorCheckBoxGroup
         For i = 0 To m_TotalCheckButton - 1
             m_CheckButtons(i).Enabled = CWelneRelGlobal.GetBit(newMask, i)
         Next
-        If Not CWelneRelGlobal.GetBit(newMask, m_Value) Then
+        If Not AnyCheckedEnabled(newMask) Then
             For i = 0 To m_TotalCheckButton - 1
                 If m_CheckButtons(i).Enabled Then
                     m_CheckButtons(i).Checked = True
-                    EventCheckedChanged(m_CheckButtons(i), Nothing)
                     Exit For
                 End If
             Next
         End If
 
     End Sub
+
+    Private Function AnyCheckedEnabled(ByVal newMask As Integer) As Boolean
+        Dim i As Integer
+        For i = 0 To m_TotalCheckButton - 1
+            If m_CheckButtons(i).Checked AndAlso CWelneRelGlobal.GetBit(newMask, i) Then Return True
+        Next
+        Return False
+    End Function
 
     Public Property StopRaiseEvent() As Boolean
         Get
