@@ -80,13 +80,15 @@ Public Class CTortalorCheckedListBox
 
             Dim i As Integer
             Dim item As CListControlItem
-            ' Every item clears its own bit, so the bits left set are positions with no item.
+            ' Every item with ItemID up to 63 clears its own bit, so the bits left set are positions with no item.
             ' Example: items 0 and 2 with value &B1111 store &B0101.
             Dim iSkippedBit As Long = &HFFFFFFFFFFFFFFFFL   '   Tutti 1
             For i = 0 To m_CheckedListBox.Items.Count - 1
                 item = DirectCast(m_CheckedListBox.Items(i), CListControlItem)
-                m_CheckedListBox.SetItemChecked(i, CWelneRelGlobal.BitTest(value, item.ItemID))
-                iSkippedBit = CWelneRelGlobal.BitClear(iSkippedBit, item.ItemID)
+                If item.ItemID <= 63 Then
+                    m_CheckedListBox.SetItemChecked(i, CWelneRelGlobal.BitTest(value, item.ItemID))
+                    iSkippedBit = CWelneRelGlobal.BitClear(iSkippedBit, item.ItemID)
+                End If
             Next
 
             ' Ripulisco il valore dai bit non validi
