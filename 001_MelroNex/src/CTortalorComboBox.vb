@@ -56,9 +56,10 @@ Public Class CTortalorComboBox
         ' The initial selection fires SelectedIndexChanged, and the flag makes the handler
         ' swallow it.
         m_ComboBox.Items.AddRange(CWelneRelGlobal.ResourcesToControlItem(baseResourceName, startResNum, endResNum))
+        Dim previousStopRaiseEvent As Boolean = m_StopRaiseEvent
         m_StopRaiseEvent = True
         Me.SelectedItem = initialItem
-        m_StopRaiseEvent = False
+        m_StopRaiseEvent = previousStopRaiseEvent
     End Sub
 
     Public Function AddItem(ByVal itemResourceName As String) As Boolean
@@ -113,7 +114,7 @@ Public Class CTortalorComboBox
         m_ComboBox.Items.RemoveAt(index)
 
         '   Se era quello selezionato seleziono il primo
-        If SelectedCurrentIndex = index Then m_ComboBox.SelectedIndex = 0
+        If SelectedCurrentIndex = index AndAlso m_ComboBox.Items.Count > 0 Then m_ComboBox.SelectedIndex = 0
 
         '   Ok
         Return True
