@@ -75,16 +75,18 @@ Public Class CTortalorListBox
         ' Events stay muted while removing and reselecting, and the caller's flag is restored
         ' afterwards.
         m_StopRaiseEvent = True
-        m_ListBox.Items.RemoveAt(m_ListBox.SelectedIndex)
-        If CBool(m_ListBox.Items.Count > 0) AndAlso OldIndex < m_ListBox.Items.Count Then
-            m_ListBox.SelectedIndex = OldIndex
-        Else
-            ' An emptied list gets -1 (no selection). Removing the last row selects the new last
-            ' row.
-            m_ListBox.SelectedIndex = m_ListBox.Items.Count - 1
-        End If
-
-        m_StopRaiseEvent = vStopRaiseEvent
+        Try
+            m_ListBox.Items.RemoveAt(m_ListBox.SelectedIndex)
+            If CBool(m_ListBox.Items.Count > 0) AndAlso OldIndex < m_ListBox.Items.Count Then
+                m_ListBox.SelectedIndex = OldIndex
+            Else
+                ' An emptied list gets -1 (no selection). Removing the last row selects the new last
+                ' row.
+                m_ListBox.SelectedIndex = m_ListBox.Items.Count - 1
+            End If
+        Finally
+            m_StopRaiseEvent = vStopRaiseEvent
+        End Try
         ' Raises one ChangedItem for the whole removal, unless the caller had muted events.
         Call EventSelectedIndexChanged(Me, Nothing)
     End Sub
