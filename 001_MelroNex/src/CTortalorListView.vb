@@ -287,6 +287,7 @@ Public Class CTortalorListView
     End Sub
     Public Sub Clear()
         Me.m_ListView.Clear()
+        m_WidthPerCento.Clear()
     End Sub
     Private Sub m_ListView_AfterLabelEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles m_ListView.AfterLabelEdit
         RaiseEvent AfterLabelEdit(sender, e)
