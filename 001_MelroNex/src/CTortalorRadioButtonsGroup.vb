@@ -56,6 +56,8 @@ Public Class CTortalorRadioButtonsGroup
 
     'Font del text del radio pulsante
     Private m_BaseFont As Font
+    'Font italic per le opzioni disabilitate, creato una sola volta
+    Private m_DisabledFont As Font
     ' Flag che indica se usare o meno x le opzioni disabilitate un font italic
     Private m_EnableFontForDisabledOption As Boolean = False
 
@@ -353,6 +355,7 @@ Public Class CTortalorRadioButtonsGroup
         End If
 
         If newValue = -1 Then
+            If m_Value = -1 Then Exit Sub
             oldValue = m_Value
 
             ' Unchecking does raise CheckedChanged, but EventCheckedChanged ignores unchecked
@@ -416,7 +419,7 @@ Public Class CTortalorRadioButtonsGroup
     End Sub
 
     ''' <summary>
-    ''' A new italic Font is built from the base font cloned at init on every mask change.
+    ''' The italic Font is built once from the base font cloned at init and reused on every mask change.
     ''' </summary>
     Private Sub UpdateMask(ByVal newMask As Integer)
         Dim disabilitoFont As Font
@@ -424,7 +427,8 @@ Public Class CTortalorRadioButtonsGroup
         Dim i, j As Integer
 
         'Imposto lo stile italico al caratter base
-        disabilitoFont = New Font(m_BaseFont, FontStyle.Italic)
+        If m_DisabledFont Is Nothing Then m_DisabledFont = New Font(m_BaseFont, FontStyle.Italic)
+        disabilitoFont = m_DisabledFont
 
         'abilito o disabilito gli controlli del radio button
         For i = 0 To m_TotalRadioButton - 1
