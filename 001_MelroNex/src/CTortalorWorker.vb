@@ -89,7 +89,15 @@ Public Class CTortalorWorker
   Protected Overrides Sub OnRunWorkerCompleted(e As System.ComponentModel.RunWorkerCompletedEventArgs)
     ' DoWork must leave a Boolean or Nothing in e.Result, and Nothing reads as False. The value is
     ' stored before the base call so RunWorkerCompleted handlers already see Result.
-    Me.m_Result = DirectCast(e.Result, Boolean)
+    If e.Error Is Nothing AndAlso Not e.Cancelled Then
+      Me.m_Result = DirectCast(e.Result, Boolean)
+    Else
+      Me.m_Result = False
+    End If
+    If m_AsyncOperation IsNot Nothing Then
+      m_AsyncOperation.OperationCompleted()
+      m_AsyncOperation = Nothing
+    End If
 
     MyBase.OnRunWorkerCompleted(e)
   End Sub
