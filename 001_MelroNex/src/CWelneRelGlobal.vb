@@ -744,8 +744,8 @@ Public Class CWelneRelGlobal
 #Region "Database functions"
   '' http://www.codeproject.com/KB/database/connection_strings.aspx
   Public Shared Function DBCopyTable(ByVal SourceDB As String, ByVal DestDB As String, ByVal TableName As String) As Boolean
-    Dim cnxSouce As OleDbConnection
-    Dim cnxDest As OleDbConnection
+    Dim cnxSouce As OleDbConnection = Nothing
+    Dim cnxDest As OleDbConnection = Nothing
     Dim cmdSource As OleDbCommand
 
     Try
@@ -774,6 +774,9 @@ Public Class CWelneRelGlobal
       End If
     Catch ex As Exception
       Return False
+    Finally
+      If cnxSouce IsNot Nothing Then cnxSouce.Dispose()
+      If cnxDest IsNot Nothing Then cnxDest.Dispose()
     End Try
   End Function
 
@@ -784,7 +787,7 @@ Public Class CWelneRelGlobal
   ''' </summary>
   Public Shared Function DBAddColumnToTable(ByVal DBPath As String, ByVal TableName As String, ByVal ColumnName As String, ByVal ValueType As String) As Boolean
     Dim cmdSource As OleDbCommand
-    Dim cnxSouce As OleDbConnection
+    Dim cnxSouce As OleDbConnection = Nothing
 
     Try
       cnxSouce = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DBPath & "; Jet OLEDB:Database Password=;")
@@ -797,6 +800,8 @@ Public Class CWelneRelGlobal
       Return True
     Catch ex As Exception
       Return False
+    Finally
+      If cnxSouce IsNot Nothing Then cnxSouce.Dispose()
     End Try
   End Function
 
