@@ -293,16 +293,17 @@ Public Class CXmlSectionEntryFile
 
         If (m_Doc Is Nothing) Then
             If (Not File.Exists(Name)) Then Return Nothing
-            m_Doc = New XmlDocument
+            Dim doc As XmlDocument = New XmlDocument
             ' With no resolver, external DTDs and entities referenced by the file are not
             ' fetched.
-            m_Doc.XmlResolver = Nothing
+            doc.XmlResolver = Nothing
             ' After a successful load, the root element name is compared with RootName, and a
             ' mismatch throws FileProfileNotCompatibleException.
-            m_Doc.Load(Name)
+            doc.Load(Name)
 
             'l'XMLDocument non si è lamentato ma controlliamo qualcos altro
-            If (m_Doc.DocumentElement.Name <> m_RootName) Then Throw New FileProfileNotCompatibleException
+            If (doc.DocumentElement.Name <> m_RootName) Then Throw New FileProfileNotCompatibleException
+            m_Doc = doc
         End If
         Return m_Doc
     End Function
