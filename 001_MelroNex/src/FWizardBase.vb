@@ -252,9 +252,12 @@ Public Class FWizardBase
                 Case "cmdBack"
                     m_ButtonRet = EButtonRet.ButtonBack
             End Select
-            ' Every button except Cancel validates first. On failure the form stays open, but
-            ' m_ButtonRet already holds the new button.
-            If Not ValidateData() Then Exit Sub
+            ' Every button except Cancel validates first. On failure the form stays open and
+            ' m_ButtonRet goes back to Cancel.
+            If Not ValidateData() Then
+                m_ButtonRet = EButtonRet.ButtonCancel
+                Exit Sub
+            End If
             GetControlData()
         End If
         Me.Close()
