@@ -43,7 +43,7 @@ Public Class FensaVik4or6DigitBox
         (ByVal ctrl As FensaVik4or6DigitBox, ByVal fieldName As String) As T
 
         Dim fieldInfo As System.Reflection.FieldInfo = _
-        GetType(NumericUpDown).GetField(fieldName, _
+        GetType(UpDownBase).GetField(fieldName, _
             System.Reflection.BindingFlags.Instance Or _
             System.Reflection.BindingFlags.NonPublic Or _
             System.Reflection.BindingFlags.FlattenHierarchy)
@@ -574,7 +574,11 @@ Public Class FensaVik4or6DigitBox
         If newTextValue = "" Or newTextValue = m_CharDecimalPoint Or newTextValue = "-" Or newTextValue = "+" Or newTextValue = "-" & m_CharDecimalPoint Or newTextValue = "+" & m_CharDecimalPoint Then
             Return True
         Else
-            newvalue = CInt(CSng(newTextValue) / m_Scale(m_DPScale).Moltiplicatore)
+            Try
+                newvalue = CInt(CSng(newTextValue) / m_Scale(m_DPScale).Moltiplicatore)
+            Catch ex As Exception
+                Return False
+            End Try
         End If
         ' Only one bound is checked while typing: the upper one when Max is not negative,
         ' otherwise the lower one. So with Min 100, typing "1" on the way to "150" is accepted,
