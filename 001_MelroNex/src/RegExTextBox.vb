@@ -42,8 +42,8 @@ Partial Public Class RegExTextBox
   Private Sub RegExTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
     ' Control keys such as BackSpace are always allowed
     If Char.IsControl(e.KeyChar) Then Exit Sub
-    ' The key is tested as if appended at the end, whatever the caret position or selection.
-    Dim NewText As String = Me.Text + e.KeyChar
+    ' The key is tested as if it replaced the selection at the caret position.
+    Dim NewText As String = Me.Text.Remove(Me.SelectionStart, Me.SelectionLength).Insert(Me.SelectionStart, e.KeyChar.ToString())
     e.Handled = Not IsValid(NewText)
   End Sub
 
