@@ -302,7 +302,7 @@ Public Class CFloatToShortDPScale
                 Else
                     ' Each division by 10 moves up one scale. Example: 123456 becomes 1234.56 at
                     ' index 7, stored as 1235, meaning 123500.
-                    Do While Math.Abs(fl) >= 10000
+                    Do While Math.Abs(fl) >= 10000 AndAlso ind < 17
                         fl = fl / 10
                         ind = ind + 1
                     Loop
