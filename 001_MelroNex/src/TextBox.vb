@@ -456,7 +456,7 @@ Public Class CFloatToIntDPScale
 
     Dim SSingle As Single
     For i As Integer = 0 To 17
-      SSingle = m_Float / m_Scale(i).MoltiplicatoreTotale
+      SSingle = CSng(m_Float / CDbl(CDec(m_Scale(i).MoltiplicatoreTotale)))
       ' Zero, negative values, values below 0.00001 and values of Smax times 10^12 or more never
       ' pass, so they throw.
       If SSingle >= Serr And SSingle < Smax Then
