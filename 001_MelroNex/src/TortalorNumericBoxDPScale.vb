@@ -59,7 +59,7 @@ Public Class TortalorNumericBoxDPScale
     (ByVal ctrl As TortalorNumericBoxDPScale, _
      ByVal fieldName As String) As T
     ' Get the field
-    Dim fi As System.Reflection.FieldInfo = GetType(NumericUpDown).GetField(fieldName, System.Reflection.BindingFlags.NonPublic Or _
+    Dim fi As System.Reflection.FieldInfo = GetType(UpDownBase).GetField(fieldName, System.Reflection.BindingFlags.NonPublic Or _
     System.Reflection.BindingFlags.Instance Or _
     System.Reflection.BindingFlags.FlattenHierarchy)
     ' Mono's UpDownBase names the same parts txtView and spnSpinner.
@@ -580,7 +580,12 @@ Public Class TortalorNumericBoxDPScale
     End If
 
     'Estrae il valore da testare
-    Dim NewValue As Integer = CInt(CSng(newTextValue) / CScale.Scale(m_DPScale).Moltiplicatore)
+    Dim NewValue As Integer
+    Try
+      NewValue = CInt(CSng(newTextValue) / CScale.Scale(m_DPScale).Moltiplicatore)
+    Catch ex As Exception
+      Return False
+    End Try
 
     'Verifica che il nuovo valore sia compatibile con la scala selezionata
     If m_ValueMax >= 0 Then
