@@ -76,7 +76,7 @@ Public Class CRs232CommAsy
             m_rs232.PortName = portName
             m_rs232.BaudRate = baudRate
             m_rs232.Parity = ConvertParity(parity)
-            m_rs232.StopBits = System.IO.Ports.StopBits.One
+            m_rs232.StopBits = ConvertStopBits(stopBit)
             m_rs232.Handshake = System.IO.Ports.Handshake.None
             m_rs232.Open()
             Me.m_BuadRateDefault = baudRate
@@ -214,7 +214,7 @@ Public Class CRs232CommAsy
             m_rs232.DiscardInBuffer()
             m_rs232.DiscardOutBuffer()
 
-            If m_rs232.BytesToRead <> 0 Then
+            If m_rs232.BytesToRead <> 0 AndAlso Debugger.IsAttached Then
                 Debugger.Break()
             End If
 
@@ -405,6 +405,7 @@ Public Class CRs232CommAsy
     ' IDisposable
     Protected Overridable Sub Dispose(ByVal disposing As Boolean)
         If Not Me.disposedValue Then
+            If disposing Then m_rs232.Dispose()
         End If
         Me.disposedValue = True
     End Sub
@@ -559,7 +560,7 @@ Public Class CTapiComm
                 ReadRx()
             End If
         Catch ex As Exception
-            Throw
+            SetSerialError(eSerialError.seUart)
         End Try
     End Sub
 
@@ -806,8 +807,9 @@ Public Class CTapiComm
 
 #Region " IDisposable Support "
     Protected Overridable Sub Dispose(ByVal disposing As Boolean)
-        ' m_CommCode is disposed only on the first call.
+        ' The timer and m_CommCode are disposed only on the first call.
         If Not Me.disposedValue Then
+            Me.m_Rs232ManagerTxRx.Dispose()
             Me.m_CommCode.Dispose()
         End If
 
