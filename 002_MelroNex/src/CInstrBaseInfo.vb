@@ -277,7 +277,7 @@ Public Class CInstrBaseInfo
     Public ReadOnly Property IsPresentR2() As Boolean
         Get
             If IsLSY Then
-                Return (HiWord(m_CodificaModuliCustom) And &H3) = 3
+                Return (HiWord(m_CodificaModuliCustom) And &HF) = 3
             Else
                 Return (m_CodificaModuliCustom And &HF) = 3
             End If
