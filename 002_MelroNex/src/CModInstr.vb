@@ -108,7 +108,7 @@ Public Class CModInstr
     ''' </summary>
     Public ReadOnly Property InstrBaseInfo() As CInstrBaseInfo
         Get
-            Return New CInstrBaseInfo(CUShort(CodificaModuliCustom))
+            Return New CInstrBaseInfo(CUShort(CodificaModuliCustom And &HFFFF))
         End Get
     End Property
 
