@@ -84,19 +84,19 @@ Public Class CModbusConnect
     End Sub
     Public Sub SetNewBaudRate(ByVal br As Integer)
         Trace.Assert(m_Rs232.IsOpen, "SetNewBaudRate(): La porta di comunicazione deve essere aperta")
-        ' br is used as an index into ListValidBaudRate and then stored unchanged in BaudRate.
+        ' br is used as an index into ListValidBaudRate, and the value found there is stored in BaudRate.
         m_Rs232.Settings(m_CommConfig.ListValidBaudRate(br))
-        m_CommConfig.BaudRate = br
+        m_CommConfig.BaudRate = m_CommConfig.ListValidBaudRate(br)
     End Sub
     Public Sub SetNewParity(ByVal parity As Integer)
         Trace.Assert(m_Rs232.IsOpen, "SetNewParity(): La porta di comunicazione deve essere aperta")
         ' Baud rate is reapplied because Settings receives baud rate and parity together.
-        m_Rs232.Settings(m_CommConfig.ListValidBaudRate(m_CommConfig.BaudRate), m_CommConfig.ListValidParity(parity))
+        m_Rs232.Settings(m_CommConfig.BaudRate, m_CommConfig.ListValidParity(parity))
         m_CommConfig.Parity = parity
     End Sub
     Public Sub SetNewStopBits(ByVal stopbits As Integer)
         Trace.Assert(m_Rs232.IsOpen, "SetNewStopBits(): La porta di comunicazione deve essere aperta")
-        m_Rs232.Settings(m_CommConfig.ListValidBaudRate(m_CommConfig.BaudRate), m_CommConfig.ListValidParity(m_CommConfig.Parity), m_CommConfig.ListValidStopBits(stopbits))
+        m_Rs232.Settings(m_CommConfig.BaudRate, m_CommConfig.ListValidParity(m_CommConfig.Parity), m_CommConfig.ListValidStopBits(stopbits))
         m_CommConfig.StopBits = stopbits
     End Sub
     '
@@ -546,7 +546,7 @@ Public Class CModbusConnect
         End If
     End Sub
     Public Function ReadMemory(ByVal NetworkAdd As Short, ByVal Addr As Short, ByVal nWord As Short, ByRef ab() As Byte) As Boolean
-        If (ab.GetLength(0) < nWord * 2 - 1) Then
+        If (ab.GetLength(0) < nWord * 2) Then
             Throw New ArgumentException("Array ab() troppo piccolo")
         End If
         ' The address is kept in m_NetworkAdd and is used by every later request until the
