@@ -156,6 +156,7 @@ Public Class CNetworkAddMsgSetup : Inherits CDataWizardBase
             .NetworkAdd = NetworkAdd
             .TotalInstrGroupNetwork = TotalInstrGroupNetwork
             .StartNetworkAddGroup = StartNetworkAddGroup
+            .InterfaceType = InterfaceType
         End With
 
     End Sub
