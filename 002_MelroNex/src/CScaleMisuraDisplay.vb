@@ -118,10 +118,10 @@ Public Class CScaleMisuraDisplay
             End If
         End If
 
-        ' Runs after every family branch, so for ProbeSelect 1 on LSX_LSE or TRX models the
-        ' table's start value is always replaced by the negated end value. HSX is not included
-        ' here and is only mirrored in its UDM35 branch.
-        If (InstrBaseInfo.IsLSX_LSE Or InstrBaseInfo.IsTRX) AndAlso ProbeSelect = 1 Then
+        ' Runs after every family branch, so for ProbeSelect 1 on LSX_LSE models the table's start
+        ' value is always replaced by the negated end value. HSX is not included here and is only
+        ' mirrored in its UDM35 branch; for TRX, ProbeSelect 1 picks the RTD table.
+        If InstrBaseInfo.IsLSX_LSE AndAlso ProbeSelect = 1 Then
             m_LimitiScalaElettrica.InizioScala = -m_LimitiScalaElettrica.FineScala
         End If
     End Sub
