@@ -40,7 +40,7 @@ Public Class CTabellaScaleMisuraElettriche
         Dim DPMin As Integer
         Dim DPMax As Integer
         ''' <summary>
-        ''' Every label except one begins with a space; keep that space when adding entries so new
+        ''' Every label begins with a space; keep that space when adding entries so new
         ''' labels match the others.
         ''' </summary>
         Dim UnitaMisura As String
@@ -430,7 +430,7 @@ Public Class CTabellaScaleMisuraElettriche
         UDM35ScaleTRX_RTD(3).FineScala = 1999
         UDM35ScaleTRX_RTD(3).DPMin = 4
         UDM35ScaleTRX_RTD(3).DPMax = 4
-        UDM35ScaleTRX_RTD(3).UnitaMisura = ""
+        UDM35ScaleTRX_RTD(3).UnitaMisura = " °C"
 
         UDM35ScaleTRX_RTD(4).InizioScala = -1999
         UDM35ScaleTRX_RTD(4).FineScala = 1999
