@@ -331,7 +331,7 @@ Friend Class FAuxProgParameter
                     Exit Do
 
                 Else
-                    Trace.WriteLine(String.Format("CodificaModuliAttesa=&h{0} CodificaModuliReale=&h{1}", Hex(m_Gestione.ModInstr.CodificaModuliCustom), Hex(m_InstrInfo.CodificaModuliCustom)))
+                    Trace.WriteLine(String.Format("CodificaModuliAttesa=&h{0} CodificaModuliReale=&h{1}", Hex(m_ModInstr.CodificaModuliCustom), Hex(m_InstrInfo.CodificaModuliCustom)))
                     m_AuxRS232Worker.UserInterfaceUpdate(1, ResourcesString("tmModuleSlotAError"), New Object() {MsgBoxStyle.Exclamation, ResourcesString("tmErrorComm")})
 
                     Return False
@@ -467,17 +467,19 @@ Friend Class FAuxProgParameter
         End If
 
         'Avvio la scrittura eventualmente partendo indietro di una posizione con la pendenza di 2 locazioni
+        Dim writeOk As Boolean = False
         If StartWriteCommand() = True Then
             UpdateProgressBar(3, "", MSecDelayStep)
             If WriteSetupMemoryInstr() = True Then
                 If EndWriteCommand() = True Then
                     Trace.WriteLine("Eseguita programmazione strumento su porta ausiliaria.")
+                    writeOk = True
                 End If
             End If
         End If
         'Restituisco esito di comunicazione al thread che ha lanciato il Worker per la gestione dei messaggi di errore
 
-        If m_Connect.CommunicationStatus <> eSerialError.NoError Then
+        If Not writeOk OrElse m_Connect.CommunicationStatus <> eSerialError.NoError Then
             e.Result = False
         Else
             e.Result = True
