@@ -70,7 +70,7 @@ Public Class FOption
         Dim initPath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         ' Starts from the path last loaded into m_Option, not from text typed in the box.
         If m_Option.HeaderPagePath <> "" Then
-            initPath = m_Option.HeaderPagePath
+            initPath = IO.Path.GetDirectoryName(m_Option.HeaderPagePath)
         End If
         ' initPath is passed ByRef and replaced with the chosen file's folder, so Combine below
         ' rebuilds the full chosen path.
@@ -100,8 +100,10 @@ Public Class FOption
             Trace.WriteLine("Percorso selezionato=" & FileDialog.FileName)
             folderName = IO.Path.GetDirectoryName(FileDialog.FileName)
             fileName = IO.Path.GetFileName(FileDialog.FileName)
+            FileDialog.Dispose()
             Return True
         End If
+        FileDialog.Dispose()
         Return False
     End Function
 
