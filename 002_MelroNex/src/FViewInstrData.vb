@@ -190,7 +190,7 @@ Public Class FViewInstrData
 
   Private Sub WorkerReadInstantaneousVariableInstr(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
     ' Runs until HandleCommError returns False: in single mode after any failed read, in group
-    ' mode only when the link reports Cancel.
+    ' mode only when the link reports Cancel or the form is closing.
     Do
 #Region "WorkerReadInstantaneousVariableInstr"
       'Svolgo operazioni senza accesso all'oggetto principale del form
@@ -414,7 +414,7 @@ Public Class FViewInstrData
   ''' </summary>
   Private Function HandleCommError() As Boolean
 #Region "HandleCommError"
-    If m_Connect.CommunicationStatus = eSerialError.Cancel Then Return False
+    If m_PendingFormClosing OrElse m_Connect.CommunicationStatus = eSerialError.Cancel Then Return False
     If m_Connect.NetworkAddMsg.OperationMode = OperationMode.GroupNetwork Then Return True           'Se la modalit?? di rete ?? abilitata non visualizzo messaggio errore
     'MODALITA' SINGOLO STRUMENTO
     If m_Connect.CommunicationStatus = eSerialError.NAck Then       'Errore Timeout
