@@ -111,14 +111,16 @@ Namespace My
             ' Necessario fare il DELETE senza passare dai dataset perchè gli adapter di 
             ' versione 0 nella tabella CompatibilityControl non funzionano in quanto le 
             ' colonne sono disallineate
-            Dim DBConn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & My.Application.Info.DirectoryPath & "\InstrProgram.cfg; Jet OLEDB:Database Password=;")
-            ' The DELETE leaves CompatibilityControl empty, so the row added by
-            ' UpdateDBBaseToVersion10000 is the only version row.
-            Dim Command As New OleDb.OleDbCommand("DELETE * FROM CompatibilityControl;")
-            Command.Connection = DBConn
-            DBConn.Open()
-            Command.ExecuteNonQuery()
-            DBConn.Close()
+            Using DBConn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & My.Application.Info.DirectoryPath & "\InstrProgram.cfg; Jet OLEDB:Database Password=;")
+                ' The DELETE leaves CompatibilityControl empty, so the row added by
+                ' UpdateDBBaseToVersion10000 is the only version row.
+                Using Command As New OleDb.OleDbCommand("DELETE * FROM CompatibilityControl;")
+                    Command.Connection = DBConn
+                    DBConn.Open()
+                    Command.ExecuteNonQuery()
+                    DBConn.Close()
+                End Using
+            End Using
         End Sub
 
         ' Esegui conversione da DB di versione base a DB di versione 10000
