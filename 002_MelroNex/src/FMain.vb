@@ -468,9 +468,11 @@ Public Class FMain
                     ' combines again.
                     folderName = Path.GetDirectoryName(dlgInit.FileName)
                     fileName = Path.GetFileName(dlgInit.FileName)
+                    dlgInit.Dispose()
                     Return True
                 End If
             End If
+            dlgInit.Dispose()
         End If
 
         Return False
