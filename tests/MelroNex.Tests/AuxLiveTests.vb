@@ -25,7 +25,8 @@ Public Class AuxLiveTests
         Dim rejected As String = String.Format(CWelneRelGlobal.ResourcesString(1505), "")
         Using New InstrumentStandIn("aux", "COM10", "--reject", rejected)
             Using closer As New MessageBoxCloser
-                TransferTests.RunDialog(New FAuxProgParameter(EnumVarie.eAction.WriteConfig, id, cc, 0))
+                ' A refused command fails the write, though the line itself had no error.
+                Assert.Equal(DialogResult.Abort, TransferTests.RunDialog(New FAuxProgParameter(EnumVarie.eAction.WriteConfig, id, cc, 0)))
                 Assert.Contains(closer.Texts, Function(t) t.Contains(String.Format(CWelneRelGlobal.ResourcesString("tmCmdError"), rejected)))
             End Using
         End Using
@@ -41,7 +42,7 @@ Public Class AuxLiveTests
     End Sub
 
     ''' <summary>Shows the live data window for a few read cycles and returns what it showed.</summary>
-    Private Shared Function ViewLiveData(ByVal cc As CCommConfig, ByVal nam As CNetworkAddMsgSetup, ByVal read As Func(Of FViewInstrData, String), Optional ByVal milliseconds As Integer = 6000) As String
+    Private Shared Function ViewLiveData(ByVal cc As CCommConfig, ByVal nam As CNetworkAddMsgSetup, ByVal read As Func(Of FViewInstrData, String), Optional ByVal milliseconds As Integer = 6000, Optional ByVal closeFromTitleBar As Boolean = False) As String
         Dim shown As String = Nothing
         Using view As New FViewInstrData
             view.Create(cc, nam)
@@ -49,7 +50,7 @@ Public Class AuxLiveTests
             AddHandler timer.Tick, Sub()
                                        timer.Stop()
                                        shown = read(view)
-                                       view.cmdCancel.PerformClick()
+                                       If closeFromTitleBar Then view.Close() Else view.cmdCancel.PerformClick()
                                    End Sub
             timer.Start()
             view.ShowDialog()
@@ -76,7 +77,8 @@ Public Class AuxLiveTests
         Using New InstrumentStandIn("modbus", "COM12", "--units", "4,5,6", "--set", "0x000B=0x1A", "--set", "0xE008=3", "--set", "4:0x3001=1234", "--set", "4:0x3005=0x0005",
                                     "--set", "5:0x000B=0x36", "--set", "5:0x1000=4321", "--set", "5:0x100D=0x000A", "--set", "6:0x3001=777", "--stop-after", "6=6")
             Dim rows As Func(Of FViewInstrData, String) = Function(v) String.Join(";", v.dgElettricData.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.FormattedValue)))))
-            Dim shown As String() = ViewLiveData(cc, nam, rows, 15000).Split(";"c)
+            ' Closed once from the title bar, the window must still stop polling the group and close.
+            Dim shown As String() = ViewLiveData(cc, nam, rows, 15000, True).Split(";"c)
             Assert.Equal("1.234,NoView,ON,OFF,ON,OFF", shown(0))
             Assert.Equal("4321,NoView,OFF,ON,OFF,ON", shown(1))
             Assert.Equal("----,----,----,----,----,----", shown(2))
