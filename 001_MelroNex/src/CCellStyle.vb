@@ -202,7 +202,7 @@ Implements ICloneable
     Public Property MultiLine() As Boolean
         Get
             ' Multi-line means wrapping is allowed, so the NoWrap flag is cleared.
-            Return CBool((m_TextFormat.FormatFlags And StringFormatFlags.NoWrap) <> StringFormatFlags.NoWrap)
+            Return (m_TextFormat.FormatFlags And StringFormatFlags.NoWrap) <> StringFormatFlags.NoWrap
         End Get
         Set(ByVal Value As Boolean)
             If Value Then

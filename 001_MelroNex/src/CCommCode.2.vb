@@ -63,7 +63,7 @@ Partial Public Class CCommCode
     'Indica se la porta è aperta
     Public ReadOnly Property IsOpen() As Boolean
         Get
-            Return CBool(Me.m_hCommFile <> -1)
+            Return Me.m_hCommFile <> -1
         End Get
     End Property
 

@@ -43,7 +43,7 @@ Public Class CTortalorListBox
             ' The match relies on CListControlItem equality finding an item from a new instance
             ' that carries only the ID. An unknown ID falls back to the first item.
             m_ListBox.SelectedIndex = m_ListBox.Items.IndexOf(New CListControlItem("", value))
-            If CBool(m_ListBox.SelectedIndex = -1) Then m_ListBox.SelectedIndex = 0
+            If m_ListBox.SelectedIndex = -1 Then m_ListBox.SelectedIndex = 0
         End Set
     End Property
     Public Property SelectedText() As String
@@ -77,7 +77,7 @@ Public Class CTortalorListBox
         m_StopRaiseEvent = True
         Try
             m_ListBox.Items.RemoveAt(m_ListBox.SelectedIndex)
-            If CBool(m_ListBox.Items.Count > 0) AndAlso OldIndex < m_ListBox.Items.Count Then
+            If m_ListBox.Items.Count > 0 AndAlso OldIndex < m_ListBox.Items.Count Then
                 m_ListBox.SelectedIndex = OldIndex
             Else
                 ' An emptied list gets -1 (no selection). Removing the last row selects the new last

@@ -62,7 +62,7 @@ Public Class CTortalorListView
         Dim ci As ColumnHeader = m_ListView.Columns.Add(Title, -2, alignment)
         m_WidthPerCento.Add(-2)
         ' The first column is always left-aligned, whatever alignment is passed.
-        If CBool(ci.Index = 0) Then
+        If ci.Index = 0 Then
             ci.TextAlign = HorizontalAlignment.Left
         Else
             ci.TextAlign = alignment
@@ -75,7 +75,7 @@ Public Class CTortalorListView
         ' Integer division truncates: a 403 px list at 25% gives 100 px.
         Dim ci As ColumnHeader = m_ListView.Columns.Add(Title, (m_ListView.Width * widthPerCento) \ 100, alignment)
         m_WidthPerCento.Add(widthPerCento)
-        If CBool(ci.Index = 0) Then
+        If ci.Index = 0 Then
             ci.TextAlign = HorizontalAlignment.Left
         Else
             ci.TextAlign = alignment
@@ -116,18 +116,18 @@ Public Class CTortalorListView
     End Sub
     Public Sub AddRow(ByVal columnText() As String, ByVal columnColor() As Color, ByVal ID As Integer, ByVal indexBitmap As Integer)
         ' Both arrays must have exactly one entry per column, or an ArgumentException is thrown.
-        If CBool(m_ListView.Columns.Count <> columnText.Count) Or CBool(m_ListView.Columns.Count <> columnColor.Count) Then Throw New ArgumentException("L'insieme dei testi o dei colori per ogni colonna non corrisponde al numero delle colonne.")
+        If m_ListView.Columns.Count <> columnText.Count Or m_ListView.Columns.Count <> columnColor.Count Then Throw New ArgumentException("L'insieme dei testi o dei colori per ogni colonna non corrisponde al numero delle colonne.")
 
         ' An indexBitmap of -1 means no image. The Tag keeps the ID for SelectedID and GetListID.
         Dim lItem As ListViewItem = m_ListView.Items.Add((ID.ToString & sKey), columnText(0), indexBitmap)
         lItem.Tag = ID
         ' Without this, the per-column ForeColor values set below would be ignored.
         lItem.UseItemStyleForSubItems = False
-        If CBool(m_DefaultForeColor = Color.Empty) Then m_DefaultForeColor = lItem.SubItems(0).ForeColor
+        If m_DefaultForeColor = Color.Empty Then m_DefaultForeColor = lItem.SubItems(0).ForeColor
         Dim i As Integer
         For i = 0 To m_ListView.Columns.Count - 1
             ' This overwrites Empty entries in the caller's own array.
-            If CBool(columnColor(i) = Color.Empty) Then columnColor(i) = m_DefaultForeColor
+            If columnColor(i) = Color.Empty Then columnColor(i) = m_DefaultForeColor
         Next
 
         lItem.SubItems(0).ForeColor = columnColor(0)
@@ -139,7 +139,7 @@ Public Class CTortalorListView
     End Sub
     Public Sub SelectID(ByVal ID As Integer)
         Dim lItemIndex As Integer = m_ListView.Items.IndexOfKey(ID.ToString & sKey)
-        If CBool(lItemIndex = -1) Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
+        If lItemIndex = -1 Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
 
         ' With MultiSelect off, this moves the selection and raises ChangedItem.
         m_ListView.Items(lItemIndex).Selected = True
@@ -147,7 +147,7 @@ Public Class CTortalorListView
 
     Public Property SelectedText() As String
         Get
-            If CBool(m_ListView.SelectedItems.Count = 0) Then
+            If m_ListView.SelectedItems.Count = 0 Then
                 Throw New Exception("Nessun elemento selezionato nella listview")
             End If
 
@@ -155,7 +155,7 @@ Public Class CTortalorListView
 
         End Get
         Set(ByVal value As String)
-            If CBool(m_ListView.SelectedItems.Count = 0) Then
+            If m_ListView.SelectedItems.Count = 0 Then
                 Throw New Exception("Nessun elemento selezionato nella listview")
             End If
 
@@ -164,7 +164,7 @@ Public Class CTortalorListView
     End Property
     Public ReadOnly Property SelectedID() As Integer
         Get
-            If CBool(m_ListView.SelectedItems.Count = 0) Then
+            If m_ListView.SelectedItems.Count = 0 Then
                 Throw New Exception("Nessun elemento selezionato nella listview")
             End If
 
@@ -189,11 +189,11 @@ Public Class CTortalorListView
     End Property
 
     Public Sub ModifyRow(ByVal columnText() As String, ByVal ID As Integer)
-        If CBool(m_ListView.Columns.Count <> columnText.Count) Then Throw New ArgumentException("L'insieme dei testi per ogni colonna non corrisponde al numero delle colonne.")
+        If m_ListView.Columns.Count <> columnText.Count Then Throw New ArgumentException("L'insieme dei testi per ogni colonna non corrisponde al numero delle colonne.")
         Dim i As Integer
         Dim lItem As ListViewItem
         Dim lItemIndex As Integer = m_ListView.Items.IndexOfKey(ID.ToString & sKey)
-        If CBool(lItemIndex = -1) Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
+        If lItemIndex = -1 Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
 
         lItem = m_ListView.Items(lItemIndex)
         For i = 0 To m_ListView.Columns.Count - 1
@@ -204,7 +204,7 @@ Public Class CTortalorListView
         Dim vRet(m_ListView.Columns.Count - 1) As String
         Dim lItem As ListViewItem
         Dim lItemIndex As Integer = m_ListView.Items.IndexOfKey(ID.ToString & sKey)
-        If CBool(lItemIndex = -1) Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
+        If lItemIndex = -1 Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
 
         lItem = m_ListView.Items(lItemIndex)
         Dim i As Integer
@@ -216,13 +216,13 @@ Public Class CTortalorListView
     End Function
 
     Public Sub ModifyRowColor(ByVal columnColor() As Color, ByVal ID As Integer)
-        If CBool(m_ListView.Columns.Count <> columnColor.Count) Then Throw New ArgumentException("L'insieme dei testi per ogni colonna non corrisponde al numero delle colonne.")
+        If m_ListView.Columns.Count <> columnColor.Count Then Throw New ArgumentException("L'insieme dei testi per ogni colonna non corrisponde al numero delle colonne.")
 
         Dim lItemIndex As Integer = m_ListView.Items.IndexOfKey(ID.ToString & sKey)
-        If CBool(lItemIndex = -1) Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
+        If lItemIndex = -1 Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
         Dim i As Integer
         For i = 0 To m_ListView.Columns.Count - 1
-            If CBool(columnColor(i) = Color.Empty) Then columnColor(i) = m_DefaultForeColor
+            If columnColor(i) = Color.Empty Then columnColor(i) = m_DefaultForeColor
         Next
 
         Dim lItem As ListViewItem = m_ListView.Items(lItemIndex)
@@ -234,7 +234,7 @@ Public Class CTortalorListView
         Dim vRet(m_ListView.Columns.Count - 1) As Color
         Dim lItem As ListViewItem
         Dim lItemIndex As Integer = m_ListView.Items.IndexOfKey(ID.ToString & sKey)
-        If CBool(lItemIndex = -1) Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
+        If lItemIndex = -1 Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
 
         lItem = m_ListView.Items(lItemIndex)
         Dim i As Integer
@@ -264,17 +264,17 @@ Public Class CTortalorListView
     Public Sub RemoveRow(ByVal ID As Integer)
 
         Dim lItemIndex As Integer = m_ListView.Items.IndexOfKey(ID.ToString & sKey)
-        If CBool(lItemIndex = -1) Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
+        If lItemIndex = -1 Then Throw New Exception("Nessun elemento corrisponde all'ID indicato")
 
         ' This must be worked out before the removal, because afterwards the selection is gone.
-        Dim root As Boolean = CBool(m_ListView.SelectedItems.Count > 0) AndAlso CBool(ID = Me.SelectedID)
+        Dim root As Boolean = m_ListView.SelectedItems.Count > 0 AndAlso ID = Me.SelectedID
 
         m_ListView.Items.RemoveAt(lItemIndex)
 
         ' Only if the removed row was selected: select the row that moved into its index, or else
         ' the new last row. For example, removing index 2 of 3 rows selects index 1.
-        If CBool(root And Me.m_ListView.Items.Count > 0) Then
-            If CBool(Me.m_ListView.Items.Count > lItemIndex) Then
+        If root And Me.m_ListView.Items.Count > 0 Then
+            If Me.m_ListView.Items.Count > lItemIndex Then
                 Me.m_ListView.Items(lItemIndex).Selected = True
             Else
                 Me.m_ListView.Items(Me.m_ListView.Items.Count - 1).Selected = True
@@ -304,7 +304,7 @@ Public Class CTortalorListView
         If e.IsSelected Then
             RaiseEvent ChangedItem()
         Else
-            If CBool(Me.TotalRow = 1) Then
+            If Me.TotalRow = 1 Then
                 'altrimenti stacca l'evento anche quando vado sull'unicio elemento
             End If
         End If
@@ -317,7 +317,7 @@ Public Class CTortalorListView
         For i = 0 To m_ListView.Columns.Count - 1
             Dim cl As ColumnHeader = m_ListView.Columns(i)
             'per escludere -2 (ottimizzazione automatica)
-            If CBool(m_WidthPerCento(i) < 0) Then
+            If m_WidthPerCento(i) < 0 Then
                 Exit For
             End If
             cl.Width = (m_ListView.Width * m_WidthPerCento(i)) \ 100
