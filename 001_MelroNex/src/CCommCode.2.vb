@@ -633,19 +633,17 @@ Partial Public Class CCommCode
         ' when a close was requested or the wait did not start.
         Dim bPendingFlag As Boolean = False
 
-        'event mask variable kept until Dispose
-        Dim ptrEvMask As IntPtr = Me.m_ptrCommEvtMask
         'initialize event mask
-        Marshal.WriteInt32(ptrEvMask, 0)
+        Marshal.WriteInt32(Me.m_ptrCommEvtMask, 0)
 
         'controlla se il thread deve terminare 
         If Me.m_CloseThread.WaitOne(0, False) = False Then
 
             'attende fino al verificarsi di un evento sulla porta di lettura
-            If WaitCommEvent(Me.m_hCommFile, ptrEvMask, Me.m_ptrOverlappedCommEvent) Then Return True
+            If WaitCommEvent(Me.m_hCommFile, Me.m_ptrCommEvtMask, Me.m_ptrOverlappedCommEvent) Then Return True
 
             'legge la mascherara dell'evento occorso
-            dwEvtMask = Marshal.ReadInt32(ptrEvMask)
+            dwEvtMask = Marshal.ReadInt32(Me.m_ptrCommEvtMask)
 
             'controlli vari
             dwErrorCode = Marshal.GetLastWin32Error()
