@@ -494,7 +494,7 @@ Friend Class FAuxProgParameter
         Dim StepCount As Integer
 
         '----------------------------MATERIALE INIZIALE 
-        For RetryIndex As Integer = 0 To 143
+        For slot As Integer = 0 To 143
             myListString.Add("NoSend")
         Next
 
