@@ -430,7 +430,7 @@ Public Class FViewInstrData
 
   Private Function VerifyPassword() As Boolean
 #Region "Verifica Password"
-    If m_InstrInfo.PasswordSetupCfg = 0 Or m_Connect.CommConfig.Password = 3721 Then Return True
+    If m_InstrInfo.PasswordSetupCfg = 0 Then Return True
     'Verifica il numerio di password se richiesto
     If m_Connect.CommConfig.Password <> m_InstrInfo.PasswordSetupCfg Then
       m_ModBusWorker.UserInterfaceUpdate(SelectMsg.MsgBox, ResourcesString("tmIncorrectPassword"), New Object() {MsgBoxStyle.Exclamation, ""})
