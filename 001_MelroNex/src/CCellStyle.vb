@@ -415,11 +415,13 @@ Implements ICloneable
 #Region "ICloneable Members"
 
     ''' <summary>
-    ''' Shallow copy: the clone shares the same StringFormat, so TextAlign, MultiLine and Trimming
-    ''' changed on a clone also change the original.
+    ''' Shallow copy with its own StringFormat, so TextAlign, MultiLine and Trimming changed on a
+    ''' clone leave the original as it is.
     ''' </summary>
     Public Function Clone() As Object Implements System.ICloneable.Clone
-        Return Me.MemberwiseClone
+        Dim copy As CCellStyle = CType(Me.MemberwiseClone, CCellStyle)
+        copy.m_TextFormat = CType(m_TextFormat.Clone, StringFormat)
+        Return copy
     End Function
 
 #End Region
