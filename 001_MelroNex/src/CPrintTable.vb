@@ -206,6 +206,9 @@ Partial Public Class CPrintTable
     Public Sub PreviewDocument()
 
         m_TotalPageDoc = GetTotalPage()
+        ' The preview shows every page, whatever range an earlier print chose.
+        m_StartPage = 0
+        m_EndPage = m_TotalPageDoc - 1
         m_PrintPreviewDialog.PrintPreviewControl.Zoom = 1
         m_PrintPreviewDialog.ShowDialog()
 
@@ -451,12 +454,12 @@ Partial Public Class CPrintTable
             TotRows = TableDataValue.Count - m_StartRecord
             ' Ceiling of remaining values over values per row. For example, 20 values with 3
             ' columns and 2 blocks give 20\6=3, and the remainder makes it 4 rows. With no data
-            ' values left this is 0, and the division below raises DivideByZeroException.
+            ' values it is 0: the fit test is skipped and one row of empty cells is drawn.
             NumRowsPerPage = TotRows \ (m_drm.MultiColumns * m_drm.Columns)
             If TotRows Mod (m_drm.MultiColumns * m_drm.Columns) <> 0 Then NumRowsPerPage += 1
 
             'riscalo il calcolo se spazio insufficente 
-            If m_drm.HeightRowData > (VPrintArea \ NumRowsPerPage) Then
+            If NumRowsPerPage > 0 AndAlso m_drm.HeightRowData > (VPrintArea \ NumRowsPerPage) Then
                 ' Rows do not all fit, so take as many as fit and continue on a new page. For
                 ' example, a 500 area with 20-high rows needing 30 rows gives 25 rows.
                 NumRowsPerPage = VPrintArea \ m_drm.HeightRowData
