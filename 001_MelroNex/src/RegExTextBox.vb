@@ -42,9 +42,11 @@ Partial Public Class RegExTextBox
   Private Sub RegExTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
     ' Control keys such as BackSpace are always allowed
     If Char.IsControl(e.KeyChar) Then Exit Sub
-    ' The key is tested as if it replaced the selection at the caret position.
+    ' The key is tested as if it replaced the selection at the caret position. It is refused only
+    ' when the text without the selection is valid, so a pattern that needs more characters (such
+    ' as four digits) can be typed one key at a time; Valid tells when the entry is complete.
     Dim NewText As String = Me.Text.Remove(Me.SelectionStart, Me.SelectionLength).Insert(Me.SelectionStart, e.KeyChar.ToString())
-    e.Handled = Not IsValid(NewText)
+    e.Handled = Not IsValid(NewText) AndAlso IsValid(Me.Text.Remove(Me.SelectionStart, Me.SelectionLength))
   End Sub
 
 
