@@ -846,6 +846,8 @@ Partial Public Class CCommCode
 
         'genera un buffer temporaneo 
         Dim BufferTemp(dwByteToWrite - 1) As Byte
+        ' Pinned while a block is written: an overlapped WriteFile reads it after the call returns.
+        Dim BufferTempPin As GCHandle = GCHandle.Alloc(BufferTemp, GCHandleType.Pinned)
 
         ' On the reset event, WaitOne is a plain delay of m_WaitTimeIntraBlockWrite ms before each
         ' block; on the signalled event it returns at once.
@@ -913,6 +915,7 @@ Partial Public Class CCommCode
         Loop While dwNumberOfBytesToWrite > 0
 
         'restituisce la condizione di uscita dal loop di scrittura
+        BufferTempPin.Free()
         SetEventWakeupThread.Close()
         Return bContinue
     End Function
@@ -1039,8 +1042,10 @@ Partial Public Class CCommCode
 
         'START READ SECT
 
+        ' Pinned until the thread ends: an overlapped ReadFile fills the buffer after the call returns.
+        Dim InputBufferPin As GCHandle = GCHandle.Alloc(InputBuffer, GCHandleType.Pinned)
         'Setup read event procedure
-        If SetupReadEvent(InputBuffer, Me.m_NumberOfBytesToRead, dwNumberOfBytesRead) = False Then Return
+        If SetupReadEvent(InputBuffer, Me.m_NumberOfBytesToRead, dwNumberOfBytesRead) = False Then InputBufferPin.Free() : Return
 
         'indica gli oggetti in attesa
         WaitToObject(0) = Me.m_CloseThread
@@ -1097,6 +1102,7 @@ Partial Public Class CCommCode
 
         'release the read communication resources
         PurgeComm(Me.m_hCommFile, PURGE_RXCLEAR Or PURGE_RXABORT)
+        InputBufferPin.Free()
 
         'rimuove l'evento dalla lista
         Me.m_SignalReadWriteThreadReady(READ_THREAD).Set()
