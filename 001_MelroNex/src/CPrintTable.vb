@@ -581,7 +581,12 @@ Partial Public Class CPrintTable
     ' Private Event Routine
     '=========================================================================================
     Private Sub Document_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles m_PrintDocument.PrintPage
-        e.HasMorePages = EseguiStampa(sender, e)
+        ' Pages before the chosen range are laid out on the same sheet without drawing, and the last
+        ' sheet is the range's last page, so only the chosen pages come out.
+        Do
+            e.HasMorePages = EseguiStampa(sender, e)
+        Loop While e.HasMorePages AndAlso m_CurrentPage <= m_StartPage
+        e.HasMorePages = e.HasMorePages AndAlso m_CurrentPage <= m_EndPage
     End Sub
 
     Private Sub Document_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles m_PrintDocument.BeginPrint

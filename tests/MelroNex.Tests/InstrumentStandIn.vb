@@ -53,11 +53,15 @@ Public Class MessageBoxCloser
         For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList()
             If f.GetType().Name.Contains("MessageBox") OrElse f.GetType().Name = "DialogForm" Then
                 Texts.Add(String.Join(" ", AllTexts(f)))
+                If Prepare IsNot Nothing Then Prepare.Invoke(AllControls(f))
                 Dim button As Windows.Forms.Button = AllControls(f).OfType(Of Windows.Forms.Button).FirstOrDefault(Function(b) b.Text = Answer OrElse b.Text = "OK")
                 If button IsNot Nothing Then button.PerformClick() Else f.Close()
             End If
         Next
     End Sub
+
+    ''' <summary>Called with a dialog's controls before its button is pressed.</summary>
+    Public Property Prepare As Action(Of IEnumerable(Of Windows.Forms.Control))
 
     ''' <summary>The button pressed where a message box asks; OK is pressed where there is no such button.</summary>
     Public Property Answer As String = "Yes"

@@ -6,11 +6,11 @@ Public Class PrintTests
     End Sub
 
     ''' <summary>Text of the PDF that the CUPS-PDF queue (.ci/start-printer) writes after action.</summary>
-    Private Shared Function PrintedText(ByVal action As Action) As String
+    Private Shared Function PrintedText(ByVal action As Action, Optional ByVal prepareDialog As Action(Of IEnumerable(Of Windows.Forms.Control)) = Nothing) As String
         Dim folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Directory.CreateDirectory(folder)
         Dim before As Integer = Directory.GetFiles(folder, "*.pdf").Length
-        Using New MessageBoxCloser With {.Answer = "OK"}
+        Using New MessageBoxCloser With {.Answer = "OK", .Prepare = prepareDialog}
             action()
         End Using
         For wait As Integer = 1 To 60
@@ -41,6 +41,16 @@ Public Class PrintTests
         options.PrintNotePiePagina = False
         options.SaveData("")
         Assert.DoesNotContain("Footnote two", PrintedText(Sub() Call New CGestioneProgrammi().PrintProgramma(id)))
+
+        ' Pages 2 to 2 of the two: one sheet, the second page.
+        printed = PrintedText(Sub() Call New CGestioneProgrammi().PrintProgramma(id),
+                              Sub(controls)
+                                  controls.OfType(Of Windows.Forms.RadioButton).First(Function(r) r.Text.Replace("&", "") = "Pages").Checked = True
+                                  controls.OfType(Of Windows.Forms.TextBox).First(Function(t) t.Text = "1").Text = "2"
+                              End Sub)
+        Assert.Equal(1, printed.Count(Function(c) c = ControlChars.FormFeed))
+        Assert.DoesNotContain(CWelneRelGlobal.ResourcesString("FWModInstr.lblTitle.Text"), printed)
+        Assert.Contains("2/2", printed)
 
         ' A TF1 on a UDM60, function 8: counter values and the filter band as their pages' boxes show them.
         Dim tfId As Integer = TestProgram.CreateNewIDProgramma()
