@@ -45,8 +45,9 @@ Partial Public Class RegExTextBox
     ' The key is tested as if it replaced the selection at the caret position. It is refused only
     ' when the text without the selection is valid, so a pattern that needs more characters (such
     ' as four digits) can be typed one key at a time; Valid tells when the entry is complete.
-    Dim NewText As String = Me.Text.Remove(Me.SelectionStart, Me.SelectionLength).Insert(Me.SelectionStart, e.KeyChar.ToString())
-    e.Handled = Not IsValid(NewText) AndAlso IsValid(Me.Text.Remove(Me.SelectionStart, Me.SelectionLength))
+    Dim TextWithoutSelection As String = Me.Text.Remove(Me.SelectionStart, Me.SelectionLength)
+    Dim NewText As String = TextWithoutSelection.Insert(Me.SelectionStart, e.KeyChar.ToString())
+    e.Handled = Not IsValid(NewText) AndAlso IsValid(TextWithoutSelection)
   End Sub
 
 
