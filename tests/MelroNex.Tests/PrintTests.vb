@@ -45,11 +45,8 @@ Public Class PrintTests
         ' Pages 2 to 2 of the two: one sheet, the second page.
         printed = PrintedText(Sub() Call New CGestioneProgrammi().PrintProgramma(id),
                               Sub(controls)
-                                  ' A tick may come again before the dialog closes: what is already set is left.
-                                  Dim pages = controls.OfType(Of Windows.Forms.RadioButton).FirstOrDefault(Function(r) r.Text.Replace("&", "") = "Pages")
-                                  Dim fromPage = controls.OfType(Of Windows.Forms.TextBox).FirstOrDefault(Function(t) t.Text = "1")
-                                  If pages IsNot Nothing Then pages.Checked = True
-                                  If fromPage IsNot Nothing Then fromPage.Text = "2"
+                                  controls.OfType(Of Windows.Forms.RadioButton).First(Function(r) r.Text.Replace("&", "") = "Pages").Checked = True
+                                  controls.OfType(Of Windows.Forms.TextBox).First(Function(t) t.Text = "1").Text = "2"
                               End Sub)
         Assert.Equal(1, printed.Count(Function(c) c = ControlChars.FormFeed))
         Assert.DoesNotContain(CWelneRelGlobal.ResourcesString("FWModInstr.lblTitle.Text"), printed)
